@@ -618,4 +618,281 @@ Partial Public Class history_record_setDataSet1
         
     End Class
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class history_recordRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablehistory_record As history_recordDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablehistory_record = CType(Me.Table,history_recordDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property cheNo() As String
+            Get
+                Return CType(Me(Me.tablehistory_record.cheNoColumn),String)
+            End Get
+            Set
+                Me(Me.tablehistory_record.cheNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property payto() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablehistory_record.paytoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'payto' in table 'history_record' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablehistory_record.paytoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property amnt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablehistory_record.amntColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'amnt' in table 'history_record' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablehistory_record.amntColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property _date() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablehistory_record.dateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'date' in table 'history_record' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablehistory_record.dateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property cheBook() As String
+            Get
+                Return CType(Me(Me.tablehistory_record.cheBookColumn),String)
+            End Get
+            Set
+                Me(Me.tablehistory_record.cheBookColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property void() As String
+            Get
+                Return CType(Me(Me.tablehistory_record.voidColumn),String)
+            End Get
+            Set
+                Me(Me.tablehistory_record.voidColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property c_date() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablehistory_record.c_dateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'c_date' in table 'history_record' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablehistory_record.c_dateColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class printqRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableprintq As printqDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableprintq = CType(Me.Table,printqDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property cheNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableprintq.cheNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'cheNo' in table 'printq' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableprintq.cheNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property payee() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableprintq.payeeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'payee' in table 'printq' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableprintq.payeeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property amnt() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableprintq.amntColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'amnt' in table 'printq' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableprintq.amntColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property _date() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableprintq.dateColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'date' in table 'printq' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableprintq.dateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property chebook() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableprintq.chebookColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'chebook' in table 'printq' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableprintq.chebookColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property c_date() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableprintq.c_dateColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'c_date' in table 'printq' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableprintq.c_dateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property t1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableprintq.t1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 't1' in table 'printq' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableprintq.t1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property t2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableprintq.t2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 't2' in table 'printq' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableprintq.t2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property t3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableprintq.t3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 't3' in table 'printq' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableprintq.t3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property t4() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableprintq.t4Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 't4' in table 'printq' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableprintq.t4Column) = value
+            End Set
+        End Property
+        
+    End Class
+    
 End Class

@@ -135,6 +135,15 @@ Partial Public Class scan
         Return newBitmap
     End Function
 
+    Private Sub PictureBox1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' A left press starts a new selection at the mouse point; PictureBox1_MouseMove sizes it
+        ' and PictureBox1_Paint draws it.
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            selecting = True
+            selection = New Rectangle(e.Location, New Size)
+        End If
+    End Sub
+
     Private Sub PictureBox1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
         If selecting Then
             selection.Width = e.X - selection.X

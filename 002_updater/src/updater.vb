@@ -20,7 +20,7 @@ Public Class updater
         Dim rgFiles As FileInfo() = di.GetFiles()
 
         For Each fi In rgFiles
-            filenames.Add(fi.ToString)
+            filenames.Add(fi.Name)
             srcSize += fi.Length
         Next
 

@@ -1,0 +1,9 @@
+Public NotInheritable Class SplashScreen1
+
+    Private Sub SplashScreen1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' The title and version come from the assembly's attributes, through My.Application.Info.
+        ApplicationTitle.Text = My.Application.Info.Title
+        Version.Text = "Version " & My.Application.Info.Version.ToString()
+    End Sub
+
+End Class

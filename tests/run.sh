@@ -1,0 +1,16 @@
+#!/bin/bash
+# Builds everything and runs the xunit tests under Mono, on a virtual display where none is set.
+set -euo pipefail
+cd "$(dirname "$0")/.."
+dotnet build ChequePrinting.slnx -nologo -v quiet
+home=$(mktemp -d)
+runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net452/xunit.console.exe)
+cd tests/ChequePrinting.Tests/bin/Debug/net48
+set +e
+HOME="$home" MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" \
+    mono "$runner" ChequePrinting.Tests.dll -parallel none -noshadow "$@" | tee "$home/out.txt"
+status=${PIPESTATUS[0]}
+set -e
+# The runner's summary, as "N passed, N failed".
+awk -F'[:,] *' '/Total:/ { print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed" }' "$home/out.txt"
+exit "$status"
