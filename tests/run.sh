@@ -2,7 +2,7 @@
 # Builds everything and runs the xunit tests under Mono, on a virtual display where none is set.
 set -euo pipefail
 cd "$(dirname "$0")/.."
-dotnet build ChequePrinting.slnx -nologo -v quiet
+dotnet build ChequePrinting.slnx -nologo -v quiet -clp:ErrorsOnly
 home=$(mktemp -d)
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net452/xunit.console.exe)
 cd tests/ChequePrinting.Tests/bin/Debug/net48

@@ -99,6 +99,8 @@ Partial Public Class mainmenu
         ' and CsizeX as height, and the page is then turned to landscape.
         PrintPreviewDialog1.Document.DefaultPageSettings.PaperSize = New Printing.PaperSize("cheque", My.Settings.CsizeY, My.Settings.CsizeX)
         PrintPreviewDialog1.Document.DefaultPageSettings.Landscape = True
+        ' Setting Document does not redraw the preview, so it is redrawn here with the new cheque.
+        PrintPreviewControl1.InvalidatePreview()
 
         ' Any value other than "preview" goes on to the print dialog; the preview controls above
         ' are updated in both cases.
@@ -110,6 +112,9 @@ Partial Public Class mainmenu
 
                 ' The printer chosen in the dialog is copied onto the document before printing.
                 Priew.PrinterSettings = PrintDialog1.PrinterSettings
+                ' Drawing the preview leaves its own print controller on the document; the cheque
+                ' goes to the printer through the standard one.
+                Priew.PrintController = New StandardPrintController()
                 Priew.Print()
             End If
         End If

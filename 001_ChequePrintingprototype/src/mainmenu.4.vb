@@ -194,8 +194,10 @@ Partial Public Class mainmenu
         Dim da As New SqlCeDataAdapter(strsql, cn)
         da.Fill(ds2, "bankche")
 
-        bankche_CB.DataSource = ds2.Tables("bankche")
+        ' DisplayMember goes first, so the SelectedIndexChanged that binding raises already reads the
+        ' book's name and loads its history.
         bankche_CB.DisplayMember = "cheBook"
+        bankche_CB.DataSource = ds2.Tables("bankche")
         cn.Close()
 
     End Sub

@@ -9,17 +9,27 @@ Imports System.Threading
 ''' </summary>
 Friend NotInheritable Class Ui
     Friend Shared ReadOnly Messages As New List(Of String)
-    Private Shared ReadOnly Answers As New Queue(Of String)
+    Private Shared ReadOnly Answers As New Queue(Of Object)
     Friend Shared Folder As String
 
     ''' <summary>
-    ''' The next modal dialog gets this answer: a button's text ("Yes", "No", "OK", "Cancel"), or
-    ''' the text typed into an input box. A dialog with none queued gets OK, or else Cancel or No.
+    ''' The next modal dialogs get these answers, in order: a button's text ("Yes", "No", "OK",
+    ''' "Cancel") or the text typed into an input box; or, for one of the program's own windows
+    ''' shown modally, an Action(Of Form) that works it. A dialog with none queued gets OK, or else
+    ''' Cancel or No.
     ''' </summary>
-    Friend Shared Sub Answer(ParamArray texts As String())
-        For Each t As String In texts
-            Answers.Enqueue(t)
+    Friend Shared Sub Answer(ParamArray given As Object())
+        For Each a As Object In given
+            Answers.Enqueue(a)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Types text into a box as a user does, so its KeyUp handlers run.
+    ''' </summary>
+    Friend Shared Sub Type(ByVal box As TextBox, ByVal text As String)
+        box.Text = text
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {New KeyEventArgs(Keys.End)})
     End Sub
 
     Friend Shared Sub Run(ByVal body As Action)
@@ -57,6 +67,22 @@ Friend NotInheritable Class Ui
     End Sub
 
     ''' <summary>
+    ''' Runs SQL on the test's database, with values as @p0, @p1, ...; gives the rows it selects.
+    ''' </summary>
+    Friend Shared Function Sql(ByVal text As String, ParamArray values As Object()) As DataTable
+        Using cn As New System.Data.SqlServerCe.SqlCeConnection("Data Source=|DataDirectory|\history_record_set.sdf")
+            cn.Open()
+            Dim cmd As New System.Data.SqlServerCe.SqlCeCommand(text, cn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Dim table As New DataTable()
+            table.Load(cmd.ExecuteReader())
+            Return table
+        End Using
+    End Function
+
+    ''' <summary>
     ''' Lets queued window messages run, as the program's message loop would.
     ''' </summary>
     Friend Shared Sub Pump()
@@ -68,22 +94,30 @@ Friend NotInheritable Class Ui
     Private Shared Sub AnswerDialog(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Not f.Visible Then Continue For
-            Dim answer As String = If(Answers.Count > 0, Answers.Dequeue(), Nothing)
+            If f.GetType().Assembly Is GetType(Cheque_Printing__prototype.mainmenu).Assembly Then
+                If Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is Action(Of Form) Then
+                    CType(Answers.Dequeue(), Action(Of Form))(f)
+                    Return
+                End If
+                Continue For
+            End If
+            Dim answer As String = If(Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is String, CStr(Answers.Peek()), Nothing)
             Dim buttons = f.Controls.OfType(Of Button)().ToList()
             Dim box As TextBox = f.Controls.OfType(Of TextBox)().FirstOrDefault()
             Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-            If text IsNot Nothing Then
-                Messages.Add(CStr(text.GetValue(f)))
-            ElseIf box IsNot Nothing Then
-                Messages.Add(String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
-                If answer IsNot Nothing Then
-                    box.Text = answer
-                    answer = "OK"
-                End If
-            Else
-                Messages.Add(f.Text)
+            Messages.Add(If(text IsNot Nothing, CStr(text?.GetValue(f)),
+                            If(box IsNot Nothing, String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)), f.Text)))
+            ' An answer goes to the first dialog that can take it: an input box takes any text, other
+            ' dialogs only the text of one of their buttons.
+            If answer IsNot Nothing AndAlso box IsNot Nothing Then
+                box.Text = answer
+                answer = "OK"
+            ElseIf Not buttons.Any(Function(b) b.Text.Replace("&", "") = answer) Then
+                answer = Nothing
             End If
-            If answer Is Nothing Then
+            If answer IsNot Nothing Then
+                Answers.Dequeue()
+            Else
                 answer = If(text IsNot Nothing AndAlso buttons.Any(Function(b) b.Text = "OK"), "OK",
                             If(buttons.Any(Function(b) b.Text = "Cancel"), "Cancel", "No"))
             End If

@@ -1,0 +1,175 @@
+Imports Cheque_Printing__prototype
+
+Public Class MainWindowTests
+
+    Private Shared Function Main() As mainmenu
+        Dim form As mainmenu = Cheque_Printing__prototype.My.MyProject.Forms.mainmenu
+        form.Show()
+        Ui.Pump()
+        Return form
+    End Function
+
+    Private Shared Sub AddBook(ByVal name As String, ByVal first As String, ByVal last As String)
+        Ui.Sql("INSERT INTO bankche VALUES (@p0, 'default', @p1, @p2)", name, first, last)
+    End Sub
+
+    Private Shared Sub AddCheque(ByVal number As String, ByVal payee As String, ByVal amount As Decimal, ByVal book As String, Optional ByVal void As String = "0")
+        Ui.Sql("INSERT INTO history_record VALUES (@p0, @p1, @p2, '2026-12-01', @p3, @p4, '2026-12-01')", number, payee, amount, book, void)
+    End Sub
+
+    Private Shared Sub FillCheque(ByVal main As mainmenu, ByVal payee As String, ByVal whole As String, ByVal cents As String)
+        main.paytoCB.Text = payee
+        Ui.Type(main.amntInDTxt, whole)
+        Ui.Type(main.centInDTxt, cents)
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsBooksHistoryFavouritesDeletedQueueAndProfile()
+        Ui.Run(
+            Sub()
+                AddBook("Book A", "000101", "000150")
+                AddCheque("000101", "Alice", 12.5D, "Book A")
+                AddCheque("000007", "Bob", 3D, "Old [Deleted] ")
+                Ui.Sql("INSERT INTO favourite VALUES ('Carol')")
+                Ui.Sql("INSERT INTO printq VALUES ('000102', 'Dan', '5', '01/12/2026', 'Book A', '01/12/2026', 'Dan', 'd', 'Five', '5.00')")
+
+                Dim form As mainmenu = Main()
+
+                Assert.Equal("Book A", form.bankche_CB.Text)
+                Assert.Equal(1, form.DataGridView1.Rows.Count)
+                Assert.Equal("Alice", form.DataGridView1.Rows(0).Cells(1).Value)
+                Assert.Equal("Carol", form.DataGridView2.Rows(0).Cells(0).Value)
+                Assert.Equal("Bob", form.DataGridView3.Rows(0).Cells(1).Value)
+                Assert.Equal("1", form.QcountL.Text)
+                Assert.Equal("default", form.profileLBL.Text)
+                Assert.Equal("000102", form.CheNoTxt.Text)
+                Assert.True(Cheque_Printing__prototype.My.MyProject.Forms.popad.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AmountInWordsFollowsTheDigitsCurrenciesAndMarkers()
+        Ui.Run(
+            Sub()
+                Dim form As mainmenu = Main()
+                FillCheque(form, "Alice", "1250", "50")
+                Assert.Equal("One Thousand Two Hundred Fifty Dollars And Fifty Cents ", form.amntTxt.Text)
+
+                form.strCheck.Checked = True
+                form.onlyCheck.Checked = True
+                Assert.Equal("***One Thousand Two Hundred Fifty Dollars And Fifty Cents Only ***", form.amntTxt.Text)
+
+                form.currencyCB.SelectedIndex = form.currencyCB.Items.IndexOf("CUSTOM")
+                form.curText.Text = "Baht"
+                form.subcurrencyCB.SelectedIndex = form.subcurrencyCB.Items.IndexOf("-NONE-")
+                Ui.Type(form.centInDTxt, "50")
+                Assert.Equal("***One Thousand Two Hundred Fifty Baht And Fifty Only ***", form.amntTxt.Text)
+                Assert.True(form.curText.Visible)
+            End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData("7", "Seven Dollars ")>
+    <InlineData("40", "Forty Dollars ")>
+    <InlineData("305", "Three Hundred Five Dollars ")>
+    <InlineData("7000", "Seven Thousand Dollars ")>
+    <InlineData("120019", "One Hundred Twenty Thousand Nineteen Dollars ")>
+    <InlineData("2005000", "Two Million Five Thousand Dollars ")>
+    Public Sub AmountInWordsAcrossTheDigitCounts(ByVal digits As String, ByVal words As String)
+        Ui.Run(
+            Sub()
+                Dim form As mainmenu = Main()
+                Ui.Type(form.amntInDTxt, digits)
+                Assert.Equal(words, form.amntTxt.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ElevenDigitsAreLeftToBeWrittenByHand()
+        Ui.Run(
+            Sub()
+                Dim form As mainmenu = Main()
+                Ui.Type(form.amntInDTxt, "12345678901")
+                Assert.Contains("Amount More than thousand million should enter manually.", Ui.Messages)
+                Assert.Equal("", form.amntTxt.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PreviewDrawsTheChequeWithTheActiveProfile()
+        Ui.Run(
+            Sub()
+                AddBook("Book A", "000101", "000150")
+                Dim form As mainmenu = Main()
+                FillCheque(form, "Alice", "1250", "50")
+                form.Button4.PerformClick()
+
+                Dim cheque As PCPrint = CType(form.PrintPreviewControl1.Document, PCPrint)
+                Assert.Equal("Alice", cheque.TextToPrint)
+                Assert.Equal("One Thousand Two Hundred Fifty Dollars And Fifty Cents ", cheque.TextToPrint3)
+                Assert.Equal("1,250.50", cheque.TextToPrint4)
+                Assert.Equal(String.Join(" ", form.CheDate.Value.ToString("dd/MM/yyyy").Select(Function(c) c.ToString())), cheque.TextToPrint2)
+                Assert.Equal(700, cheque.DefaultPageSettings.PaperSize.Height)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAndPrintRecordsTheChequeClearsTheFieldsAndMovesToTheNextNumber()
+        Ui.Run(
+            Sub()
+                AddBook("Book A", "000101", "000150")
+                Dim form As mainmenu = Main()
+                FillCheque(form, "Alice", "1250", "50")
+                Ui.Answer("Cancel")
+                form.saveprintbtn.PerformClick()
+
+                Dim row As DataRow = Ui.Sql("SELECT * FROM history_record").Rows(0)
+                Assert.Equal("000101", row("cheNo"))
+                Assert.Equal("Alice", row("payto"))
+                Assert.Equal(1250.5D, row("amnt"))
+                Assert.Equal(form.CheDate.Value.Date, row("date"))
+                Assert.Equal("Book A", row("cheBook"))
+                Assert.Equal("0", row("void"))
+                Assert.Equal(Date.Today, row("c_date"))
+                Assert.Contains("Print", Ui.Messages)
+                Assert.Equal("000102", form.CheNoTxt.Text)
+                Assert.Equal("", form.amntInDTxt.Text)
+                Assert.Equal("", form.paytoCB.Text)
+                Assert.Equal(1, form.DataGridView1.Rows.Count)
+            End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData("", "1250", "000101", "Amount cannot be empty.")>
+    <InlineData("Alice", "1250", "", "Cheque number cannot be empty.")>
+    <InlineData("Alice", "1250", "000100", "This cheque number already exist, please choose next cheque number.")>
+    Public Sub SaveRefusesAnIncompleteChequeOrAUsedNumber(ByVal payee As String, ByVal amount As String, ByVal number As String, ByVal message As String)
+        Ui.Run(
+            Sub()
+                AddBook("Book A", "000100", "000150")
+                AddCheque("000100", "Zed", 1D, "Book A")
+                Dim form As mainmenu = Main()
+                If payee = "" Then Ui.Type(form.amntInDTxt, "") Else FillCheque(form, payee, amount, "00")
+                form.CheNoTxt.Text = number
+                form.saveprintbtn.PerformClick()
+
+                Assert.Equal(message, Ui.Messages(0))
+                Assert.Equal(1, Ui.Sql("SELECT * FROM history_record").Rows.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveRefusesAnEmptyPayee()
+        Ui.Run(
+            Sub()
+                AddBook("Book A", "000101", "000150")
+                Dim form As mainmenu = Main()
+                FillCheque(form, "", "1250", "00")
+                form.saveprintbtn.PerformClick()
+
+                Assert.Equal("Invalid Payee name.", Ui.Messages(0))
+                Assert.Equal(0, Ui.Sql("SELECT * FROM history_record").Rows.Count)
+            End Sub)
+    End Sub
+
+End Class
