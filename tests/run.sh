@@ -4,6 +4,8 @@ set -euo pipefail
 cd "$(dirname "$0")/.."
 dotnet build ChequePrinting.slnx -nologo -v quiet -clp:ErrorsOnly
 home=$(mktemp -d)
+# Windows Explorer's stand-in, found on the PATH as the program runs it.
+export PATH="$PWD/stubs/explorer:$PATH"
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net452/xunit.console.exe)
 cd tests/ChequePrinting.Tests/bin/Debug/net48
 set +e

@@ -711,7 +711,8 @@ Partial Public Class mainmenu
             ' Rows whose column 6 value is 1 are drawn struck through; new history rows are saved
             ' with '0' there.
             If DataGridView1.Item(6, i).Value = 1 Then
-                DataGridView1.Rows(i).DefaultCellStyle.Font = New Font(ft, FontStyle.Strikeout)
+                ' The row gets a style of its own, as rows may share their template's style.
+                DataGridView1.Rows(i).DefaultCellStyle = New DataGridViewCellStyle(DataGridView1.Rows(i).DefaultCellStyle) With {.Font = New Font(ft, FontStyle.Strikeout)}
             End If
         Next
     End Sub

@@ -440,9 +440,9 @@ Partial Public Class mainmenu
             cn.ConnectionString = constr
             cn.Open()
             Dim da As New SqlCeDataAdapter(strsql, cn)
-            ' Removing the grid row marks its DataRow deleted in ds0; remove_record then writes
+            ' Deleting the grid row's DataRow marks it deleted in ds0; remove_record then writes
             ' that to the database. The row index comes from the last right-click.
-            DataGridView1.Rows.RemoveAt(selected)
+            CType(DataGridView1.Rows(selected).DataBoundItem, DataRowView).Delete()
             remove_record(da, tablename)
             cn.Close()
             view_history()
@@ -467,9 +467,9 @@ Partial Public Class mainmenu
             cn.ConnectionString = constr
             cn.Open()
             Dim da As New SqlCeDataAdapter(strsql, cn)
-            ' Removing the grid row marks its DataRow deleted in ds1, which remove_record then
+            ' Deleting the grid row's DataRow marks it deleted in ds1, which remove_record then
             ' writes out.
-            DataGridView2.Rows.RemoveAt(selected)
+            CType(DataGridView2.Rows(selected).DataBoundItem, DataRowView).Delete()
             remove_record(da, tablename)
             cn.Close()
             view_fav()

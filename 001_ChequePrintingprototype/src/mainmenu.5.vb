@@ -243,7 +243,7 @@ Partial Public Class mainmenu
             CNchk.Open()
             DAchk = New SqlCeDataAdapter(selectchk, CNchk)
 
-            DataGridView3.Rows.RemoveAt(selected)
+            CType(DataGridView3.Rows(selected).DataBoundItem, DataRowView).Delete()
             remove_record(DAchk, boxtype)
 
             CNchk.Close()
@@ -270,7 +270,7 @@ Partial Public Class mainmenu
             DAchk = New SqlCeDataAdapter(selectchk, CNchk)
 
             For i As Integer = 0 To DataGridView3.Rows.Count - 1
-                DataGridView3.Rows.RemoveAt(0)
+                CType(DataGridView3.Rows(0).DataBoundItem, DataRowView).Delete()
             Next
             remove_record(DAchk, boxtype)
 

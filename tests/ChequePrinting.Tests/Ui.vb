@@ -67,6 +67,21 @@ Friend NotInheritable Class Ui
     End Sub
 
     ''' <summary>
+    ''' Right-clicks a grid's row, as a user does before choosing from its menu.
+    ''' </summary>
+    Friend Shared Sub RightClick(ByVal grid As DataGridView, ByVal row As Integer)
+        GetType(DataGridView).GetMethod("OnCellMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(
+            grid, {New DataGridViewCellMouseEventArgs(0, row, 1, 1, New MouseEventArgs(MouseButtons.Right, 1, 1, 1, 0))})
+    End Sub
+
+    ''' <summary>
+    ''' Works one of the program's own windows when it is shown modally.
+    ''' </summary>
+    Friend Shared Function Window(Of T As Form)(ByVal work As Action(Of T)) As Action(Of Form)
+        Return Sub(f) work(CType(f, T))
+    End Function
+
+    ''' <summary>
     ''' Runs SQL on the test's database, with values as @p0, @p1, ...; gives the rows it selects.
     ''' </summary>
     Friend Shared Function Sql(ByVal text As String, ParamArray values As Object()) As DataTable
@@ -96,7 +111,13 @@ Friend NotInheritable Class Ui
             If Not f.Modal OrElse Not f.Visible Then Continue For
             If f.GetType().Assembly Is GetType(Cheque_Printing__prototype.mainmenu).Assembly Then
                 If Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is Action(Of Form) Then
-                    CType(Answers.Dequeue(), Action(Of Form))(f)
+                    ' A tick does not come again while its handler runs, so a timer of its own answers
+                    ' the dialogs that the window opens meanwhile.
+                    Using nested As New Windows.Forms.Timer With {.Interval = 50}
+                        AddHandler nested.Tick, AddressOf AnswerDialog
+                        nested.Start()
+                        CType(Answers.Dequeue(), Action(Of Form))(f)
+                    End Using
                     Return
                 End If
                 Continue For
