@@ -7,6 +7,11 @@ home=$(mktemp -d)
 # Windows Explorer's stand-in, found on the PATH as the program runs it.
 export PATH="$PWD/stubs/explorer:$PATH"
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net452/xunit.console.exe)
+# The licence server's stand-in, reached through http_proxy as the program runs it.
+mono stubs/LicenseServer/bin/Debug/net48/LicenseServer.exe 8642 > "$home/licence-server.log" &
+server=$!
+trap 'kill $server' EXIT
+export http_proxy=http://127.0.0.1:8642
 cd tests/ChequePrinting.Tests/bin/Debug/net48
 set +e
 HOME="$home" MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" \
