@@ -106,7 +106,7 @@ Partial Public Class scan
             chequephoto = OpenFileDialog1.FileName
             PictureBox1.ImageLocation = chequephoto
             ' File name without its folder. It becomes the temp file suffix, as in "cheque
-            ' paper\temp\<profile>-cheque.png".
+            ' paper/temp/<profile>-cheque.png".
             prntsetting.extension = OpenFileDialog1.SafeFileName
             PictureBox1.Refresh()
             PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
@@ -233,6 +233,8 @@ Partial Public Class scan
         stp3W.Value = 0
         stp3H.Value = 0
 
+        ' Closing first ends ShowDialog as usual, so the windows behind are enabled again.
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -241,11 +243,12 @@ Partial Public Class scan
     End Sub
 
     Private Sub finishbtn_Click(sender As Object, e As EventArgs) Handles finishbtn.Click
-        ' Relative path, resolved against the current working directory.
-        If Not IO.Directory.Exists("cheque paper\temp") Then
-            IO.Directory.CreateDirectory("cheque paper\temp")
+        ' Relative path, resolved against the current working directory; forward slashes serve
+        ' Windows and Linux alike.
+        If Not IO.Directory.Exists("cheque paper/temp") Then
+            IO.Directory.CreateDirectory("cheque paper/temp")
         End If
-        Dim tempfile As String = "cheque paper\temp\" & prntsetting.profile & "-" & prntsetting.extension
+        Dim tempfile As String = "cheque paper/temp/" & prntsetting.profile & "-" & prntsetting.extension
 
         ' With no image, only the paper size is passed on; no file is written and picChange stays
         ' unset.
@@ -259,6 +262,7 @@ Partial Public Class scan
             stp3W.Value = 0
             stp3H.Value = 0
             PictureBox1.Dispose()
+            Me.Close()
             Me.Dispose()
             Return
 
@@ -291,6 +295,7 @@ Partial Public Class scan
         stp3W.Value = 0
         stp3H.Value = 0
         PictureBox1.Dispose()
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -10,6 +10,7 @@ Imports System.Threading
 Friend NotInheritable Class Ui
     Friend Shared ReadOnly Messages As New List(Of String)
     Private Shared ReadOnly Answers As New Queue(Of Object)
+    Private Shared ReadOnly Seen As New HashSet(Of Form)
     Friend Shared Folder As String
 
     ''' <summary>
@@ -35,6 +36,7 @@ Friend NotInheritable Class Ui
     Friend Shared Sub Run(ByVal body As Action)
         Messages.Clear()
         Answers.Clear()
+        Seen.Clear()
         Dim home As String = AppDomain.CurrentDomain.BaseDirectory
         Folder = Path.Combine(Path.GetTempPath(), "cheque-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Folder)
@@ -106,6 +108,17 @@ Friend NotInheritable Class Ui
         Next
     End Sub
 
+    ''' <summary>
+    ''' Lets window messages run until the condition holds, as a user waits for a picture to load.
+    ''' </summary>
+    Friend Shared Sub Until(ByVal condition As Func(Of Boolean))
+        Dim limit As DateTime = DateTime.Now.AddSeconds(10)
+        Do Until condition() OrElse DateTime.Now > limit
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+    End Sub
+
     Private Shared Sub AnswerDialog(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Not f.Visible Then Continue For
@@ -122,17 +135,22 @@ Friend NotInheritable Class Ui
                 End If
                 Continue For
             End If
+            ' A dialog is answered from the tick after the one that first sees it, once it has set
+            ' itself up.
+            If Seen.Add(f) Then Continue For
             Dim answer As String = If(Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is String, CStr(Answers.Peek()), Nothing)
             Dim buttons = f.Controls.OfType(Of Button)().ToList()
-            Dim box As TextBox = f.Controls.OfType(Of TextBox)().FirstOrDefault()
+            Dim opens As Boolean = buttons.Any(Function(b) b.Text = "Open")
+            Dim box As Control = If(opens, f.Controls.OfType(Of ComboBox)().Last(Function(c) c.GetType() Is GetType(ComboBox)),
+                                    f.Controls.OfType(Of TextBox)().FirstOrDefault())
             Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-            Messages.Add(If(text IsNot Nothing, CStr(text?.GetValue(f)),
-                            If(box IsNot Nothing, String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)), f.Text)))
-            ' An answer goes to the first dialog that can take it: an input box takes any text, other
-            ' dialogs only the text of one of their buttons.
+            Messages.Add(If(text IsNot Nothing, CStr(text.GetValue(f)),
+                            If(box IsNot Nothing AndAlso Not opens, String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)), f.Text)))
+            ' An answer goes to the first dialog that can take it: an input box or a file dialog takes
+            ' any text, other dialogs only the text of one of their buttons.
             If answer IsNot Nothing AndAlso box IsNot Nothing Then
                 box.Text = answer
-                answer = "OK"
+                answer = If(opens, "Open", "OK")
             ElseIf Not buttons.Any(Function(b) b.Text.Replace("&", "") = answer) Then
                 answer = Nothing
             End If
