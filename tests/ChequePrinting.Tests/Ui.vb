@@ -69,6 +69,13 @@ Friend NotInheritable Class Ui
     End Sub
 
     ''' <summary>
+    ''' Clicks a control that is not a button, such as the labels that serve as buttons.
+    ''' </summary>
+    Friend Shared Sub Click(ByVal target As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
     ''' Right-clicks a grid's row, as a user does before choosing from its menu.
     ''' </summary>
     Friend Shared Sub RightClick(ByVal grid As DataGridView, ByVal row As Integer)
