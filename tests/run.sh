@@ -7,6 +7,8 @@ home=$(mktemp -d)
 # Windows Explorer's stand-in, found on the PATH as the program runs it.
 export PATH="$PWD/stubs/explorer:$PATH"
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net452/xunit.console.exe)
+# The printer's stand-in: the print dialogs that the tests cancel need a printer to be there.
+bash stubs/printer/start-printer.sh > "$home/printer.log" 2>&1
 # The licence server's stand-in, reached through http_proxy as the program runs it.
 mono stubs/LicenseServer/bin/Debug/net48/LicenseServer.exe 8642 > "$home/licence-server.log" &
 server=$!
