@@ -12,7 +12,7 @@ bash stubs/printer/start-printer.sh > "$home/printer.log" 2>&1
 # The licence server's stand-in, reached through http_proxy as the program runs it.
 mono stubs/LicenseServer/bin/Debug/net48/LicenseServer.exe 8642 > "$home/licence-server.log" &
 server=$!
-trap 'kill $server' EXIT
+trap 'kill $server 2>/dev/null || true' EXIT
 export http_proxy=http://127.0.0.1:8642
 cd tests/ChequePrinting.Tests/bin/Debug/net48
 set +e

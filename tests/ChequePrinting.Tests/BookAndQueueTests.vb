@@ -2,13 +2,6 @@ Imports Cheque_Printing__prototype
 
 Public Class BookAndQueueTests
 
-    Private Shared Function Main() As mainmenu
-        Dim form As mainmenu = Cheque_Printing__prototype.My.MyProject.Forms.mainmenu
-        form.Show()
-        Ui.Pump()
-        Return form
-    End Function
-
     Private Shared Sub AddBook(ByVal name As String, ByVal first As String, ByVal last As String)
         Ui.Sql("INSERT INTO bankche VALUES (@p0, 'default', @p1, @p2)", name, first, last)
     End Sub
@@ -22,7 +15,7 @@ Public Class BookAndQueueTests
         Ui.Run(
             Sub()
                 AddBook("Book A", "000101", "000150")
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 form.paytoCB.Text = "Alice"
                 Ui.Type(form.amntInDTxt, "1250")
                 Ui.Type(form.centInDTxt, "50")
@@ -62,7 +55,7 @@ Public Class BookAndQueueTests
     Public Sub AddingABookAsksItsNameThenSetsItUp()
         Ui.Run(
             Sub()
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 Ui.Answer("Bank B", Ui.Window(Of chequebooksetting)(
                     Sub(setting)
                         setting.autoInc.Checked = True
@@ -88,7 +81,7 @@ Public Class BookAndQueueTests
         Ui.Run(
             Sub()
                 AddBook("Book A", "000101", "000150")
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 form.ToolStripMenuItem1.PerformClick()
                 Dim setting As chequebooksetting = Cheque_Printing__prototype.My.MyProject.Forms.chequebooksetting
                 Ui.Answer("Yes", "Yes")
@@ -107,7 +100,7 @@ Public Class BookAndQueueTests
                 AddBook("Book A", "000101", "000110")
                 AddCheque("000101", "Book A")
                 AddCheque("000103", "Book A")
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 Assert.Equal("000102", form.CheNoTxt.Text)
 
                 form.nextBtn.PerformClick()
@@ -128,7 +121,7 @@ Public Class BookAndQueueTests
                 AddCheque("000101", "Book A")
                 AddCheque("000102", "Book A")
                 Ui.Answer("No")
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 Assert.Contains("No more available page. Do you wish to renew your cheque book now ? ", Ui.Messages)
                 Assert.Equal("000102", form.CheNoTxt.Text)
 
@@ -151,7 +144,7 @@ Public Class BookAndQueueTests
                 AddBook("Book A", "000101", "000150")
                 AddBook("Book B", "000201", "000250")
                 AddCheque("000101", "Book A")
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 Ui.Answer(Ui.Window(Of removechebook)(
                     Sub(remove)
                         remove.chebookCB.SelectedIndex = remove.chebookCB.FindStringExact("Book A")

@@ -2,13 +2,6 @@ Imports Cheque_Printing__prototype
 
 Public Class FavouriteAndHistoryTests
 
-    Private Shared Function Main() As mainmenu
-        Dim form As mainmenu = Cheque_Printing__prototype.My.MyProject.Forms.mainmenu
-        form.Show()
-        Ui.Pump()
-        Return form
-    End Function
-
     Private Shared Sub AddCheque(ByVal number As String, ByVal payee As String, ByVal amount As Decimal, ByVal book As String)
         Ui.Sql("INSERT INTO history_record VALUES (@p0, @p1, @p2, '2026-12-01', @p3, '0', '2026-12-01')", number, payee, amount, book)
     End Sub
@@ -21,7 +14,7 @@ Public Class FavouriteAndHistoryTests
     Public Sub FavouritePayeesAreAddedByButtonAndMenuDeletedAndSearched()
         Ui.Run(
             Sub()
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 form.paytoCB.Text = "Dave"
                 form.Button2.PerformClick()
                 Assert.Equal("Dave", form.paytoCB.Text)
@@ -48,7 +41,7 @@ Public Class FavouriteAndHistoryTests
     Public Sub AnEmptyFavouriteIsRefused()
         Ui.Run(
             Sub()
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 form.paytoCB.Text = ""
                 form.Button2.PerformClick()
                 Assert.Equal({"Invalid payee name."}, Ui.Messages.ToArray())
@@ -64,7 +57,7 @@ Public Class FavouriteAndHistoryTests
                 AddCheque("000101", "Alice", 12.5D, "Book A")
                 AddCheque("000102", "Bob", 300D, "Book A")
                 AddCheque("000103", "Carol", 7D, "Book A")
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
 
                 Ui.Answer("102")
                 form.ChequeNoToolStripMenuItem.PerformClick()
@@ -105,7 +98,7 @@ Public Class FavouriteAndHistoryTests
                 AddCheque("000102", "Bob", 2D, "Old [Deleted] ")
                 AddCheque("000103", "Carol", 3D, "Old [Deleted] ")
                 AddCheque("000201", "Dan", 4D, "Book A")
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 Assert.Equal(3, form.DataGridView3.Rows.Count)
 
                 Ui.RightClick(form.DataGridView3, 1)
@@ -125,7 +118,7 @@ Public Class FavouriteAndHistoryTests
         Ui.Run(
             Sub()
                 Ui.Sql("INSERT INTO favourite VALUES ('Kept')")
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 Ui.Answer("Yes")
                 form.ExportToolStripMenuItem1.PerformClick()
 

@@ -2,18 +2,11 @@ Imports Cheque_Printing__prototype
 
 Public Class HelpAndUpdateTests
 
-    Private Shared Function Main() As mainmenu
-        Dim form As mainmenu = Cheque_Printing__prototype.My.MyProject.Forms.mainmenu
-        form.Show()
-        Ui.Pump()
-        Return form
-    End Function
-
     <Fact>
     Public Sub HelpOverlayHowToWindowAndAboutBoxShow()
         Ui.Run(
             Sub()
-                Dim menu As mainmenu = Main()
+                Dim menu As mainmenu = Ui.MainWindow()
                 Ui.Click(menu.helpL)
                 Assert.True(menu.Timer1.Enabled)
                 Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(f) f.Owner Is menu AndAlso f.Opacity > 0.9 AndAlso f.FormBorderStyle = FormBorderStyle.None)
@@ -35,7 +28,7 @@ Public Class HelpAndUpdateTests
     Public Sub CurrencyChoicesAreKeptAcrossARestart()
         Ui.Run(
             Sub()
-                Dim menu As mainmenu = Main()
+                Dim menu As mainmenu = Ui.MainWindow()
                 menu.currencyCB.SelectedIndex = menu.currencyCB.Items.IndexOf("Euros")
                 menu.subcurrencyCB.SelectedIndex = menu.subcurrencyCB.Items.IndexOf("Pence")
                 Cheque_Printing__prototype.My.Settings.Reload()
@@ -51,7 +44,7 @@ Public Class HelpAndUpdateTests
     Public Sub UpdateOpensTheUpdaterWindow()
         Ui.Run(
             Sub()
-                Dim menu As mainmenu = Main()
+                Dim menu As mainmenu = Ui.MainWindow()
                 menu.CheckForUpdateToolStripMenuItem.PerformClick()
                 Dim updater As updating = Cheque_Printing__prototype.My.MyProject.Forms.updating
                 Assert.True(updater.Visible)

@@ -2,13 +2,6 @@ Imports Cheque_Printing__prototype
 
 Public Class MainWindowTests
 
-    Private Shared Function Main() As mainmenu
-        Dim form As mainmenu = Cheque_Printing__prototype.My.MyProject.Forms.mainmenu
-        form.Show()
-        Ui.Pump()
-        Return form
-    End Function
-
     Private Shared Sub AddBook(ByVal name As String, ByVal first As String, ByVal last As String)
         Ui.Sql("INSERT INTO bankche VALUES (@p0, 'default', @p1, @p2)", name, first, last)
     End Sub
@@ -33,7 +26,7 @@ Public Class MainWindowTests
                 Ui.Sql("INSERT INTO favourite VALUES ('Carol')")
                 Ui.Sql("INSERT INTO printq VALUES ('000102', 'Dan', '5', '01/12/2026', 'Book A', '01/12/2026', 'Dan', 'd', 'Five', '5.00')")
 
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
 
                 Assert.Equal("Book A", form.bankche_CB.Text)
                 Assert.Equal(1, form.DataGridView1.Rows.Count)
@@ -51,7 +44,7 @@ Public Class MainWindowTests
     Public Sub AmountInWordsFollowsTheDigitsCurrenciesAndMarkers()
         Ui.Run(
             Sub()
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 FillCheque(form, "Alice", "1250", "50")
                 Assert.Equal("One Thousand Two Hundred Fifty Dollars And Fifty Cents ", form.amntTxt.Text)
 
@@ -78,7 +71,7 @@ Public Class MainWindowTests
     Public Sub AmountInWordsAcrossTheDigitCounts(ByVal digits As String, ByVal words As String)
         Ui.Run(
             Sub()
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 Ui.Type(form.amntInDTxt, digits)
                 Assert.Equal(words, form.amntTxt.Text)
             End Sub)
@@ -88,7 +81,7 @@ Public Class MainWindowTests
     Public Sub ElevenDigitsAreLeftToBeWrittenByHand()
         Ui.Run(
             Sub()
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 Ui.Type(form.amntInDTxt, "12345678901")
                 Assert.Contains("Amount More than thousand million should enter manually.", Ui.Messages)
                 Assert.Equal("", form.amntTxt.Text)
@@ -100,7 +93,7 @@ Public Class MainWindowTests
         Ui.Run(
             Sub()
                 AddBook("Book A", "000101", "000150")
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 FillCheque(form, "Alice", "1250", "50")
                 form.Button4.PerformClick()
 
@@ -118,7 +111,7 @@ Public Class MainWindowTests
         Ui.Run(
             Sub()
                 AddBook("Book A", "000101", "000150")
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 FillCheque(form, "Alice", "1250", "50")
                 Ui.Answer("Cancel")
                 form.saveprintbtn.PerformClick()
@@ -148,7 +141,7 @@ Public Class MainWindowTests
             Sub()
                 AddBook("Book A", "000100", "000150")
                 AddCheque("000100", "Zed", 1D, "Book A")
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 If payee = "" Then Ui.Type(form.amntInDTxt, "") Else FillCheque(form, payee, amount, "00")
                 form.CheNoTxt.Text = number
                 form.saveprintbtn.PerformClick()
@@ -163,7 +156,7 @@ Public Class MainWindowTests
         Ui.Run(
             Sub()
                 AddBook("Book A", "000101", "000150")
-                Dim form As mainmenu = Main()
+                Dim form As mainmenu = Ui.MainWindow()
                 FillCheque(form, "", "1250", "00")
                 form.saveprintbtn.PerformClick()
 

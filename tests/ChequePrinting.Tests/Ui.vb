@@ -107,6 +107,16 @@ Friend NotInheritable Class Ui
     End Function
 
     ''' <summary>
+    ''' Shows the main window, as the program does at its start.
+    ''' </summary>
+    Friend Shared Function MainWindow() As Cheque_Printing__prototype.mainmenu
+        Dim form As Cheque_Printing__prototype.mainmenu = Cheque_Printing__prototype.My.MyProject.Forms.mainmenu
+        form.Show()
+        Pump()
+        Return form
+    End Function
+
+    ''' <summary>
     ''' Lets queued window messages run, as the program's message loop would.
     ''' </summary>
     Friend Shared Sub Pump()

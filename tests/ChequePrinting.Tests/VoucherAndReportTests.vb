@@ -2,13 +2,6 @@ Imports Cheque_Printing__prototype
 
 Public Class VoucherAndReportTests
 
-    Private Shared Function Main() As mainmenu
-        Dim form As mainmenu = Cheque_Printing__prototype.My.MyProject.Forms.mainmenu
-        form.Show()
-        Ui.Pump()
-        Return form
-    End Function
-
     Private Shared Sub AddCheque(ByVal number As String, ByVal payee As String, ByVal amount As Decimal, ByVal day As String, ByVal book As String, Optional ByVal void As String = "0")
         Ui.Sql("INSERT INTO history_record VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p3)", number, payee, amount, day, book, void)
     End Sub
@@ -23,7 +16,7 @@ Public Class VoucherAndReportTests
             Sub()
                 Ui.Sql("INSERT INTO bankche VALUES ('Book A', 'default', '000101', '000150')")
                 AddCheque("000101", "Alice", 1000D, "2026-12-01", "Book A")
-                Dim menu As mainmenu = Main()
+                Dim menu As mainmenu = Ui.MainWindow()
                 Ui.RightClick(menu.DataGridView1, 0)
                 menu.pvoucherToolStripMenuItem.PerformClick()
                 Dim v As payvoucher = Cheque_Printing__prototype.My.MyProject.Forms.payvoucher
@@ -73,7 +66,7 @@ Public Class VoucherAndReportTests
     Public Sub TheVoucherButtonNeedsAChosenCheque()
         Ui.Run(
             Sub()
-                Dim menu As mainmenu = Main()
+                Dim menu As mainmenu = Ui.MainWindow()
                 menu.ToolStripButton2.PerformClick()
                 Assert.Equal({"No selected data"}, Ui.Messages.ToArray())
             End Sub)
@@ -89,7 +82,7 @@ Public Class VoucherAndReportTests
                 AddCheque("000104", "Alice", 40D, "2026-12-02", "Book A", "1")
                 Ui.Sql("INSERT INTO bankche VALUES ('Book A', 'default', '0', '0')")
                 Ui.Sql("INSERT INTO bankche VALUES ('Book B', 'default', '0', '0')")
-                Dim menu As mainmenu = Main()
+                Dim menu As mainmenu = Ui.MainWindow()
                 menu.ToolStripButton1.PerformClick()
                 Dim r As reportsum = Cheque_Printing__prototype.My.MyProject.Forms.reportsum
                 r.byAccCB.SelectedIndex = r.byAccCB.FindStringExact("Book A")
@@ -127,7 +120,7 @@ Public Class VoucherAndReportTests
                 AddCheque("000102", "Bob", 20D, "2026-11-15", "Book A")
                 AddCheque("000103", "Alice", 30D, "2026-12-05", "Book B")
                 Ui.Sql("INSERT INTO bankche VALUES ('Book A', 'default', '0', '0')")
-                Dim menu As mainmenu = Main()
+                Dim menu As mainmenu = Ui.MainWindow()
                 menu.ToolStripButton3.PerformClick()
                 Dim a As analysisReport = Cheque_Printing__prototype.My.MyProject.Forms.analysisReport
                 a.alltimechk.Checked = True
