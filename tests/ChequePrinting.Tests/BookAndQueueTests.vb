@@ -2,19 +2,11 @@ Imports Cheque_Printing__prototype
 
 Public Class BookAndQueueTests
 
-    Private Shared Sub AddBook(ByVal name As String, ByVal first As String, ByVal last As String)
-        Ui.Sql("INSERT INTO bankche VALUES (@p0, 'default', @p1, @p2)", name, first, last)
-    End Sub
-
-    Private Shared Sub AddCheque(ByVal number As String, ByVal book As String)
-        Ui.Sql("INSERT INTO history_record VALUES (@p0, 'Zed', 1, '2026-12-01', @p1, '0', '2026-12-01')", number, book)
-    End Sub
-
     <Fact>
     Public Sub SavedToTheQueueThenListedSelectedPrintedAndDeletedInTheQueueWindow()
         Ui.Run(
             Sub()
-                AddBook("Book A", "000101", "000150")
+                Ui.AddBook("Book A", "000101", "000150")
                 Dim form As mainmenu = Ui.MainWindow()
                 form.paytoCB.Text = "Alice"
                 Ui.Type(form.amntInDTxt, "1250")
@@ -80,7 +72,7 @@ Public Class BookAndQueueTests
     Public Sub SettingUpABookWithoutARangeTurnsNumberingOff()
         Ui.Run(
             Sub()
-                AddBook("Book A", "000101", "000150")
+                Ui.AddBook("Book A", "000101", "000150")
                 Dim form As mainmenu = Ui.MainWindow()
                 form.ToolStripMenuItem1.PerformClick()
                 Dim setting As chequebooksetting = Cheque_Printing__prototype.My.MyProject.Forms.chequebooksetting
@@ -97,9 +89,9 @@ Public Class BookAndQueueTests
     Public Sub NextAndPreviousSkipUsedNumbersAndStopAtTheBooksFirstNumber()
         Ui.Run(
             Sub()
-                AddBook("Book A", "000101", "000110")
-                AddCheque("000101", "Book A")
-                AddCheque("000103", "Book A")
+                Ui.AddBook("Book A", "000101", "000110")
+                Ui.AddCheque("000101", "Zed", 1D, "Book A")
+                Ui.AddCheque("000103", "Zed", 1D, "Book A")
                 Dim form As mainmenu = Ui.MainWindow()
                 Assert.Equal("000102", form.CheNoTxt.Text)
 
@@ -117,9 +109,9 @@ Public Class BookAndQueueTests
     Public Sub TheEndOfABookOffersToRenewIt()
         Ui.Run(
             Sub()
-                AddBook("Book A", "000101", "000102")
-                AddCheque("000101", "Book A")
-                AddCheque("000102", "Book A")
+                Ui.AddBook("Book A", "000101", "000102")
+                Ui.AddCheque("000101", "Zed", 1D, "Book A")
+                Ui.AddCheque("000102", "Zed", 1D, "Book A")
                 Ui.Answer("No")
                 Dim form As mainmenu = Ui.MainWindow()
                 Assert.Contains("No more available page. Do you wish to renew your cheque book now ? ", Ui.Messages)
@@ -141,9 +133,9 @@ Public Class BookAndQueueTests
     Public Sub RemovingABookKeepsItsChequesAsDeleted()
         Ui.Run(
             Sub()
-                AddBook("Book A", "000101", "000150")
-                AddBook("Book B", "000201", "000250")
-                AddCheque("000101", "Book A")
+                Ui.AddBook("Book A", "000101", "000150")
+                Ui.AddBook("Book B", "000201", "000250")
+                Ui.AddCheque("000101", "Zed", 1D, "Book A")
                 Dim form As mainmenu = Ui.MainWindow()
                 Ui.Answer(Ui.Window(Of removechebook)(
                     Sub(remove)

@@ -2,10 +2,6 @@ Imports Cheque_Printing__prototype
 
 Public Class FavouriteAndHistoryTests
 
-    Private Shared Sub AddCheque(ByVal number As String, ByVal payee As String, ByVal amount As Decimal, ByVal book As String)
-        Ui.Sql("INSERT INTO history_record VALUES (@p0, @p1, @p2, '2026-12-01', @p3, '0', '2026-12-01')", number, payee, amount, book)
-    End Sub
-
     Private Shared Function Payees() As String()
         Return Ui.Sql("SELECT payee FROM favourite ORDER BY payee").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray()
     End Function
@@ -53,10 +49,10 @@ Public Class FavouriteAndHistoryTests
     Public Sub HistoryIsSearchedVoidedUnvoidedAndDeleted()
         Ui.Run(
             Sub()
-                Ui.Sql("INSERT INTO bankche VALUES ('Book A', 'default', '000101', '000150')")
-                AddCheque("000101", "Alice", 12.5D, "Book A")
-                AddCheque("000102", "Bob", 300D, "Book A")
-                AddCheque("000103", "Carol", 7D, "Book A")
+                Ui.AddBook("Book A", "000101", "000150")
+                Ui.AddCheque("000101", "Alice", 12.5D, "Book A")
+                Ui.AddCheque("000102", "Bob", 300D, "Book A")
+                Ui.AddCheque("000103", "Carol", 7D, "Book A")
                 Dim form As mainmenu = Ui.MainWindow()
 
                 Ui.Answer("102")
@@ -94,10 +90,10 @@ Public Class FavouriteAndHistoryTests
     Public Sub DeletedBooksChequesAreRemovedOneByOneOrAll()
         Ui.Run(
             Sub()
-                AddCheque("000101", "Alice", 1D, "Old [Deleted] ")
-                AddCheque("000102", "Bob", 2D, "Old [Deleted] ")
-                AddCheque("000103", "Carol", 3D, "Old [Deleted] ")
-                AddCheque("000201", "Dan", 4D, "Book A")
+                Ui.AddCheque("000101", "Alice", 1D, "Old [Deleted] ")
+                Ui.AddCheque("000102", "Bob", 2D, "Old [Deleted] ")
+                Ui.AddCheque("000103", "Carol", 3D, "Old [Deleted] ")
+                Ui.AddCheque("000201", "Dan", 4D, "Book A")
                 Dim form As mainmenu = Ui.MainWindow()
                 Assert.Equal(3, form.DataGridView3.Rows.Count)
 

@@ -4,7 +4,7 @@ Imports Cheque_Printing__prototype
 Public Class LayoutTests
 
     Private Shared Function Layout() As prntsetting
-        Ui.Sql("INSERT INTO bankche VALUES ('Book A', 'default', '000101', '000150')")
+        Ui.AddBook("Book A", "000101", "000150")
         Dim main As mainmenu = Cheque_Printing__prototype.My.MyProject.Forms.mainmenu
         main.Show()
         main.ToolStripButton5.PerformClick()

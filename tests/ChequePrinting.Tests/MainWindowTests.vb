@@ -2,14 +2,6 @@ Imports Cheque_Printing__prototype
 
 Public Class MainWindowTests
 
-    Private Shared Sub AddBook(ByVal name As String, ByVal first As String, ByVal last As String)
-        Ui.Sql("INSERT INTO bankche VALUES (@p0, 'default', @p1, @p2)", name, first, last)
-    End Sub
-
-    Private Shared Sub AddCheque(ByVal number As String, ByVal payee As String, ByVal amount As Decimal, ByVal book As String, Optional ByVal void As String = "0")
-        Ui.Sql("INSERT INTO history_record VALUES (@p0, @p1, @p2, '2026-12-01', @p3, @p4, '2026-12-01')", number, payee, amount, book, void)
-    End Sub
-
     Private Shared Sub FillCheque(ByVal main As mainmenu, ByVal payee As String, ByVal whole As String, ByVal cents As String)
         main.paytoCB.Text = payee
         Ui.Type(main.amntInDTxt, whole)
@@ -20,9 +12,9 @@ Public Class MainWindowTests
     Public Sub StartShowsBooksHistoryFavouritesDeletedQueueAndProfile()
         Ui.Run(
             Sub()
-                AddBook("Book A", "000101", "000150")
-                AddCheque("000101", "Alice", 12.5D, "Book A")
-                AddCheque("000007", "Bob", 3D, "Old [Deleted] ")
+                Ui.AddBook("Book A", "000101", "000150")
+                Ui.AddCheque("000101", "Alice", 12.5D, "Book A")
+                Ui.AddCheque("000007", "Bob", 3D, "Old [Deleted] ")
                 Ui.Sql("INSERT INTO favourite VALUES ('Carol')")
                 Ui.Sql("INSERT INTO printq VALUES ('000102', 'Dan', '5', '01/12/2026', 'Book A', '01/12/2026', 'Dan', 'd', 'Five', '5.00')")
 
@@ -92,7 +84,7 @@ Public Class MainWindowTests
     Public Sub PreviewDrawsTheChequeWithTheActiveProfile()
         Ui.Run(
             Sub()
-                AddBook("Book A", "000101", "000150")
+                Ui.AddBook("Book A", "000101", "000150")
                 Dim form As mainmenu = Ui.MainWindow()
                 FillCheque(form, "Alice", "1250", "50")
                 form.Button4.PerformClick()
@@ -110,7 +102,7 @@ Public Class MainWindowTests
     Public Sub SaveAndPrintRecordsTheChequeClearsTheFieldsAndMovesToTheNextNumber()
         Ui.Run(
             Sub()
-                AddBook("Book A", "000101", "000150")
+                Ui.AddBook("Book A", "000101", "000150")
                 Dim form As mainmenu = Ui.MainWindow()
                 FillCheque(form, "Alice", "1250", "50")
                 Ui.Answer("Cancel")
@@ -139,8 +131,8 @@ Public Class MainWindowTests
     Public Sub SaveRefusesAnIncompleteChequeOrAUsedNumber(ByVal payee As String, ByVal amount As String, ByVal number As String, ByVal message As String)
         Ui.Run(
             Sub()
-                AddBook("Book A", "000100", "000150")
-                AddCheque("000100", "Zed", 1D, "Book A")
+                Ui.AddBook("Book A", "000100", "000150")
+                Ui.AddCheque("000100", "Zed", 1D, "Book A")
                 Dim form As mainmenu = Ui.MainWindow()
                 If payee = "" Then Ui.Type(form.amntInDTxt, "") Else FillCheque(form, payee, amount, "00")
                 form.CheNoTxt.Text = number
@@ -155,7 +147,7 @@ Public Class MainWindowTests
     Public Sub SaveRefusesAnEmptyPayee()
         Ui.Run(
             Sub()
-                AddBook("Book A", "000101", "000150")
+                Ui.AddBook("Book A", "000101", "000150")
                 Dim form As mainmenu = Ui.MainWindow()
                 FillCheque(form, "", "1250", "00")
                 form.saveprintbtn.PerformClick()

@@ -90,6 +90,18 @@ Friend NotInheritable Class Ui
         Return Sub(f) work(CType(f, T))
     End Function
 
+    Friend Shared Sub AddBook(ByVal name As String, ByVal first As String, ByVal last As String)
+        Sql("INSERT INTO bankche VALUES (@p0, 'default', @p1, @p2)", name, first, last)
+    End Sub
+
+    ''' <summary>
+    ''' A history row, dated and created on the given day.
+    ''' </summary>
+    Friend Shared Sub AddCheque(ByVal number As String, ByVal payee As String, ByVal amount As Decimal, ByVal book As String,
+                                Optional ByVal day As String = "2026-12-01", Optional ByVal void As String = "0")
+        Sql("INSERT INTO history_record VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p3)", number, payee, amount, day, book, void)
+    End Sub
+
     ''' <summary>
     ''' Runs SQL on the test's database, with values as @p0, @p1, ...; gives the rows it selects.
     ''' </summary>

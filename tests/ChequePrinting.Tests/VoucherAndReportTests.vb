@@ -2,10 +2,6 @@ Imports Cheque_Printing__prototype
 
 Public Class VoucherAndReportTests
 
-    Private Shared Sub AddCheque(ByVal number As String, ByVal payee As String, ByVal amount As Decimal, ByVal day As String, ByVal book As String, Optional ByVal void As String = "0")
-        Ui.Sql("INSERT INTO history_record VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p3)", number, payee, amount, day, book, void)
-    End Sub
-
     Private Shared Function Column(ByVal sql As String) As Object()
         Return Ui.Sql(sql).Rows.Cast(Of DataRow)().Select(Function(r) r(0)).ToArray()
     End Function
@@ -14,8 +10,8 @@ Public Class VoucherAndReportTests
     Public Sub AVoucherTakesItemsAndTheRemainderAndIsSavedListedViewedAndDeleted()
         Ui.Run(
             Sub()
-                Ui.Sql("INSERT INTO bankche VALUES ('Book A', 'default', '000101', '000150')")
-                AddCheque("000101", "Alice", 1000D, "2026-12-01", "Book A")
+                Ui.AddBook("Book A", "000101", "000150")
+                Ui.AddCheque("000101", "Alice", 1000D, "Book A", "2026-12-01")
                 Dim menu As mainmenu = Ui.MainWindow()
                 Ui.RightClick(menu.DataGridView1, 0)
                 menu.pvoucherToolStripMenuItem.PerformClick()
@@ -76,12 +72,12 @@ Public Class VoucherAndReportTests
     Public Sub TheSummaryReportShowsTheChequesThatItsFiltersSelect()
         Ui.Run(
             Sub()
-                AddCheque("000101", "Alice", 10D, "2026-12-01", "Book A")
-                AddCheque("000102", "Bob", 20D, "2026-11-15", "Book A")
-                AddCheque("000103", "Alice", 30D, "2026-12-05", "Book B")
-                AddCheque("000104", "Alice", 40D, "2026-12-02", "Book A", "1")
-                Ui.Sql("INSERT INTO bankche VALUES ('Book A', 'default', '0', '0')")
-                Ui.Sql("INSERT INTO bankche VALUES ('Book B', 'default', '0', '0')")
+                Ui.AddCheque("000101", "Alice", 10D, "Book A", "2026-12-01")
+                Ui.AddCheque("000102", "Bob", 20D, "Book A", "2026-11-15")
+                Ui.AddCheque("000103", "Alice", 30D, "Book B", "2026-12-05")
+                Ui.AddCheque("000104", "Alice", 40D, "Book A", "2026-12-02", "1")
+                Ui.AddBook("Book A", "0", "0")
+                Ui.AddBook("Book B", "0", "0")
                 Dim menu As mainmenu = Ui.MainWindow()
                 menu.ToolStripButton1.PerformClick()
                 Dim r As reportsum = Cheque_Printing__prototype.My.MyProject.Forms.reportsum
@@ -116,10 +112,10 @@ Public Class VoucherAndReportTests
     Public Sub TheAnalysisReportChartsTheChosenChequesByKindAndMode()
         Ui.Run(
             Sub()
-                AddCheque("000101", "Alice", 10D, "2026-12-01", "Book A")
-                AddCheque("000102", "Bob", 20D, "2026-11-15", "Book A")
-                AddCheque("000103", "Alice", 30D, "2026-12-05", "Book B")
-                Ui.Sql("INSERT INTO bankche VALUES ('Book A', 'default', '0', '0')")
+                Ui.AddCheque("000101", "Alice", 10D, "Book A", "2026-12-01")
+                Ui.AddCheque("000102", "Bob", 20D, "Book A", "2026-11-15")
+                Ui.AddCheque("000103", "Alice", 30D, "Book B", "2026-12-05")
+                Ui.AddBook("Book A", "0", "0")
                 Dim menu As mainmenu = Ui.MainWindow()
                 menu.ToolStripButton3.PerformClick()
                 Dim a As analysisReport = Cheque_Printing__prototype.My.MyProject.Forms.analysisReport
