@@ -11,10 +11,6 @@ Public NotInheritable Class SqlCeCommand
     Public Sub New()
     End Sub
 
-    Public Sub New(ByVal commandText As String)
-        Me.CommandText = commandText
-    End Sub
-
     Public Sub New(ByVal commandText As String, ByVal connection As SqlCeConnection)
         Me.CommandText = commandText
         _connection = connection

@@ -14,13 +14,6 @@ Public NotInheritable Class SqlCeConnection
     Private _tables As New Dictionary(Of String, List(Of KeyValuePair(Of String, Boolean)))(StringComparer.OrdinalIgnoreCase)
     Friend Inner As SqliteConnection
 
-    Public Sub New()
-    End Sub
-
-    Public Sub New(ByVal connectionString As String)
-        Me.ConnectionString = connectionString
-    End Sub
-
     Public Overrides Property ConnectionString As String
         Get
             Return _connectionString

@@ -1,5 +1,3 @@
-Imports Cheque_Printing__prototype
-
 Public Class FavouriteAndHistoryTests
 
     Private Shared Function Payees() As String()

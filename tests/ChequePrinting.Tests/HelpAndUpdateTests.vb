@@ -1,5 +1,3 @@
-Imports Cheque_Printing__prototype
-
 Public Class HelpAndUpdateTests
 
     <Fact>

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Cheque_Printing__prototype
-
 Public Class LayoutTests
 
     Private Shared Function Layout() As prntsetting

@@ -1,5 +1,3 @@
-Imports Cheque_Printing__prototype
-
 Public Class LicenceTests
 
     ' The key's digits that the window compares with the user name "ALICE" (1293577777) stand where

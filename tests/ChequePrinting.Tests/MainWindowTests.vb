@@ -1,5 +1,3 @@
-Imports Cheque_Printing__prototype
-
 Public Class MainWindowTests
 
     Private Shared Sub FillCheque(ByVal main As mainmenu, ByVal payee As String, ByVal whole As String, ByVal cents As String)

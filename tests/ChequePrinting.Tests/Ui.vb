@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
-
 ''' <summary>
 ''' Runs a test as the program runs: on a thread of its own, so each test gets its own default
 ''' form instances (My.Forms), with a fresh copy of the shipped database as |DataDirectory| and
@@ -106,7 +103,7 @@ Friend NotInheritable Class Ui
     ''' Runs SQL on the test's database, with values as @p0, @p1, ...; gives the rows it selects.
     ''' </summary>
     Friend Shared Function Sql(ByVal text As String, ParamArray values As Object()) As DataTable
-        Using cn As New System.Data.SqlServerCe.SqlCeConnection("Data Source=|DataDirectory|\history_record_set.sdf")
+        Using cn As New System.Data.SqlServerCe.SqlCeConnection With {.ConnectionString = "Data Source=|DataDirectory|\history_record_set.sdf"}
             cn.Open()
             Dim cmd As New System.Data.SqlServerCe.SqlCeCommand(text, cn)
             For i As Integer = 0 To values.Length - 1

@@ -1,5 +1,3 @@
-Imports Cheque_Printing__prototype
-
 Public Class VoucherAndReportTests
 
     Private Shared Function Column(ByVal sql As String) As Object()
