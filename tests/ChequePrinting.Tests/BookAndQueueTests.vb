@@ -142,7 +142,7 @@ Public Class BookAndQueueTests
                     End Sub), "Yes")
                 form.RemoveToolStripMenuItem1.PerformClick()
 
-                Assert.Equal("Book B", Ui.Sql("SELECT cheBook FROM bankche").Rows.Cast(Of DataRow)().Single()(0))
+                Assert.Equal({"Book B"}, Ui.Column("SELECT cheBook FROM bankche"))
                 Assert.Equal("Book A [Deleted] ", Ui.Sql("SELECT cheBook FROM history_record").Rows(0)(0))
                 Assert.Equal("000101", form.DataGridView3.Rows(0).Cells(0).Value)
             End Sub)

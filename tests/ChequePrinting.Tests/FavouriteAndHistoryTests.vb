@@ -1,9 +1,5 @@
 Public Class FavouriteAndHistoryTests
 
-    Private Shared Function Payees() As String()
-        Return Ui.Sql("SELECT payee FROM favourite ORDER BY payee").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray()
-    End Function
-
     <Fact>
     Public Sub FavouritePayeesAreAddedByButtonAndMenuDeletedAndSearched()
         Ui.Run(
@@ -14,7 +10,7 @@ Public Class FavouriteAndHistoryTests
                 Assert.Equal("Dave", form.paytoCB.Text)
                 Ui.Answer("Erin")
                 form.addnew.PerformClick()
-                Assert.Equal({"Dave", "Erin"}, Payees())
+                Assert.Equal({"Dave", "Erin"}, Ui.Column("SELECT payee FROM favourite ORDER BY payee"))
 
                 Ui.Answer("ERI")
                 form.search.PerformClick()
@@ -26,7 +22,7 @@ Public Class FavouriteAndHistoryTests
                 Ui.RightClick(form.DataGridView2, 0)
                 Ui.Answer("Yes")
                 form.delfav.PerformClick()
-                Assert.Equal({"Erin"}, Payees())
+                Assert.Equal({"Erin"}, Ui.Column("SELECT payee FROM favourite ORDER BY payee"))
                 Assert.Equal(1, form.DataGridView2.Rows.Count)
             End Sub)
     End Sub
@@ -39,7 +35,7 @@ Public Class FavouriteAndHistoryTests
                 form.paytoCB.Text = ""
                 form.Button2.PerformClick()
                 Assert.Equal({"Invalid payee name."}, Ui.Messages.ToArray())
-                Assert.Empty(Payees())
+                Assert.Empty(Ui.Column("SELECT payee FROM favourite ORDER BY payee"))
             End Sub)
     End Sub
 
@@ -79,7 +75,7 @@ Public Class FavouriteAndHistoryTests
                 Ui.RightClick(form.DataGridView1, 0)
                 Ui.Answer("Yes")
                 form.Delete.PerformClick()
-                Assert.Equal({"000102", "000103"}, Ui.Sql("SELECT cheNo FROM history_record ORDER BY cheNo").Rows.Cast(Of DataRow)().Select(Function(r) r(0)).ToArray())
+                Assert.Equal({"000102", "000103"}, Ui.Column("SELECT cheNo FROM history_record ORDER BY cheNo"))
                 Assert.Equal(2, form.DataGridView1.Rows.Count)
             End Sub)
     End Sub
@@ -98,11 +94,11 @@ Public Class FavouriteAndHistoryTests
                 Ui.RightClick(form.DataGridView3, 1)
                 Ui.Answer("Yes")
                 form.RemoveToolStripMenuItem2.PerformClick()
-                Assert.Equal({"000101", "000103", "000201"}, Ui.Sql("SELECT cheNo FROM history_record ORDER BY cheNo").Rows.Cast(Of DataRow)().Select(Function(r) r(0)).ToArray())
+                Assert.Equal({"000101", "000103", "000201"}, Ui.Column("SELECT cheNo FROM history_record ORDER BY cheNo"))
 
                 Ui.Answer("Yes")
                 form.RemoveAllToolStripMenuItem.PerformClick()
-                Assert.Equal({"000201"}, Ui.Sql("SELECT cheNo FROM history_record").Rows.Cast(Of DataRow)().Select(Function(r) r(0)).ToArray())
+                Assert.Equal({"000201"}, Ui.Column("SELECT cheNo FROM history_record"))
                 Assert.Equal(0, form.DataGridView3.Rows.Count)
             End Sub)
     End Sub

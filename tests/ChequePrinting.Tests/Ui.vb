@@ -126,6 +126,13 @@ Friend NotInheritable Class Ui
     End Function
 
     ''' <summary>
+    ''' The first column of the rows that the SQL selects.
+    ''' </summary>
+    Friend Shared Function Column(ByVal text As String) As Object()
+        Return Sql(text).Rows.Cast(Of DataRow)().Select(Function(r) r(0)).ToArray()
+    End Function
+
+    ''' <summary>
     ''' Lets queued window messages run, as the program's message loop would.
     ''' </summary>
     Friend Shared Sub Pump()

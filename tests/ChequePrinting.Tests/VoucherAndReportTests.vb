@@ -1,9 +1,5 @@
 Public Class VoucherAndReportTests
 
-    Private Shared Function Column(ByVal sql As String) As Object()
-        Return Ui.Sql(sql).Rows.Cast(Of DataRow)().Select(Function(r) r(0)).ToArray()
-    End Function
-
     <Fact>
     Public Sub AVoucherTakesItemsAndTheRemainderAndIsSavedListedViewedAndDeleted()
         Ui.Run(
@@ -34,7 +30,7 @@ Public Class VoucherAndReportTests
                 v.Button3.PerformClick()
 
                 Assert.Equal({"000101", "1000", "1000", Date.Today.ToString("dd/MM/yy"), "Alice"}, Ui.Sql("SELECT * FROM pvrecord").Rows(0).ItemArray)
-                Assert.Equal({"Paper", "Unspecific amount"}, Column("SELECT [desc] FROM pvdt WHERE pvID = '1000' ORDER BY descID"))
+                Assert.Equal({"Paper", "Unspecific amount"}, Ui.Column("SELECT [desc] FROM pvdt WHERE pvID = '1000' ORDER BY descID"))
                 Assert.Equal({"1000", "Office", "December"}, Ui.Sql("SELECT pvID, noteT, note FROM pvnote").Rows(0).ItemArray)
                 Assert.Contains("Report: Report1.rdlc", v.ReportViewer1.Text)
                 Assert.Contains("voucherNo = 1000", v.ReportViewer1.Text)
@@ -50,8 +46,8 @@ Public Class VoucherAndReportTests
                 Ui.RightClick(v.pv_list_dg, 0)
                 Ui.Answer("Yes")
                 v.delete.PerformClick()
-                Assert.Empty(Column("SELECT pvID FROM pvrecord"))
-                Assert.Empty(Column("SELECT pvID FROM pvdt"))
+                Assert.Empty(Ui.Column("SELECT pvID FROM pvrecord"))
+                Assert.Empty(Ui.Column("SELECT pvID FROM pvdt"))
                 Assert.Equal(0, v.pv_list_dg.Rows.Count)
             End Sub)
     End Sub
