@@ -223,6 +223,7 @@ Partial Public Class mainmenu
         amntInDTxt.Clear()
         amntTxt.Clear()
         centInDTxt.Text = "00"
+        string2 = ""
         paytoCB.Text = ""
     End Sub
   

@@ -785,6 +785,10 @@ Public Class payvoucher
         cmd3 = New SqlCeCommand(strsql, conn)
         cmd3.Parameters.AddWithValue("@pvID", deletepvID)
         cmd3.ExecuteNonQuery()
+        strsql = "DELETE FROM pvnote WHERE pvID=@pvID"
+        cmd3 = New SqlCeCommand(strsql, conn)
+        cmd3.Parameters.AddWithValue("@pvID", deletepvID)
+        cmd3.ExecuteNonQuery()
         conn.Close()
     End Sub
 

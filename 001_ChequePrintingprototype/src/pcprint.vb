@@ -12,6 +12,7 @@ Public Class PCPrint
     Private _text2 As String
     Private _text3 As String
     Private _text4 As String
+    Private Shared ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
 
     Public Property TextToPrint() As String
         Get
@@ -70,8 +71,23 @@ Public Class PCPrint
         End If
     End Sub
 
+    ' Mono's preview draws each page on an image of the paper size as given, whatever Landscape
+    ' says, so a turned page is handed to it with its turned size.
+    Protected Overrides Sub OnQueryPageSettings(ByVal e As QueryPageSettingsEventArgs)
+        MyBase.OnQueryPageSettings(e)
+        If OnMono AndAlso PrintController.IsPreview AndAlso e.PageSettings.Landscape Then
+            e.PageSettings.PaperSize = New Printing.PaperSize("cheque", e.PageSettings.PaperSize.Height, e.PageSettings.PaperSize.Width)
+        End If
+    End Sub
+
     Protected Overrides Sub OnPrintPage(ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         MyBase.OnPrintPage(e)
+        ' On a printer, libgdiplus places text in points but lines and text boxes in hundredths of
+        ' an inch; drawing in points through a 0.72 scale puts both where Windows puts them.
+        If OnMono AndAlso Not PrintController.IsPreview Then
+            e.Graphics.PageUnit = GraphicsUnit.Point
+            e.Graphics.ScaleTransform(0.72F, 0.72F)
+        End If
 
         Dim newfont As Font
 

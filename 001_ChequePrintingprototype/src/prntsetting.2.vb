@@ -41,10 +41,11 @@ Partial Public Class prntsetting
 
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The profile list is loaded first, so that ValueSet can select the saved profile in it.
         ' The saved profile is applied before ValueLoad runs. Button3 uses the same ValueSet then
         ' ValueLoad order to reload a layout.
-        ValueSet(My.Settings.profile)
         dropboxload()
+        ValueSet(My.Settings.profile)
 
         get_setting_value()
         ValueLoad()

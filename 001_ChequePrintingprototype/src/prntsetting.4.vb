@@ -176,13 +176,15 @@ Partial Public Class prntsetting
             formatLBL.Text = FontDialog1.Font.Name.ToString
             sizeLBL.Text = FontDialog1.Font.Size.ToString & "pt"
             styleLBL.Text = FontDialog1.Font.Style.ToString
-            previewTextbox.Font = FontDialog1.Font
-            nameTxt.Font = FontDialog1.Font
-            amntTxt.Font = FontDialog1.Font
-            dateTXT.Font = FontDialog1.Font
-            amntInDTxt.Font = FontDialog1.Font
+            ' The controls get a copy, as the dialog disposes its own Font when it is shown again.
+            Dim chosen As Font = CType(FontDialog1.Font.Clone(), Font)
+            previewTextbox.Font = chosen
+            nameTxt.Font = chosen
+            amntTxt.Font = chosen
+            dateTXT.Font = chosen
+            amntInDTxt.Font = chosen
             ' This string form is what gets saved in @p13. stringToFont turns it back into a Font.
-            fonts = fontToString(FontDialog1.Font)
+            fonts = fontToString(chosen)
         End If
     End Sub
 

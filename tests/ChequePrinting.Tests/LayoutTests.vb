@@ -121,4 +121,46 @@ Public Class LayoutTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub TheLayoutWindowOpensOnTheActiveProfileWithItsValues()
+        Ui.Run(
+            Sub()
+                Dim form As prntsetting = Layout()
+                Ui.Answer("wide")
+                form.saveasBtn.PerformClick()
+                Ui.Sql("UPDATE bankche SET styleProfile = 'wide'")
+                form.paytoX.Value = 120
+                form.Button1.PerformClick()
+                form.Close()
+
+                Cheque_Printing__prototype.My.MyProject.Forms.mainmenu.ToolStripButton5.PerformClick()
+                Ui.Pump()
+                form = Cheque_Printing__prototype.My.MyProject.Forms.prntsetting
+                Assert.Equal("wide", form.profileCb.Text)
+                Assert.Equal(120D, form.paytoX.Value)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AChosenFontOutlivesTheFontDialogShownAgain()
+        Ui.Run(
+            Sub()
+                Dim form As prntsetting = Layout()
+                form.TabControl1.SelectedTab = form.TabPage2
+                Dim size = Function(points As String) CType(
+                    Sub(dialog As Form)
+                        dialog.Controls.OfType(Of ListBox)().First().SelectedItem = points
+                        dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                    End Sub, Action(Of Form))
+                Ui.Answer(size("12"), size("18"))
+                form.Button5.PerformClick()
+                Dim shown As Font = form.previewTextbox.Font
+                form.Button5.PerformClick()
+
+                Assert.Equal("18pt", form.sizeLBL.Text)
+                ' The window kept showing the first choice while the dialog was open again.
+                Assert.True(shown.GetHeight() > 0)
+            End Sub)
+    End Sub
+
 End Class

@@ -119,6 +119,9 @@ Public Class MainWindowTests
                 Assert.Equal("", form.amntInDTxt.Text)
                 Assert.Equal("", form.paytoCB.Text)
                 Assert.Equal(1, form.DataGridView1.Rows.Count)
+                ' The next cheque is worded without the saved cheque's cents.
+                Ui.Type(form.amntInDTxt, "800")
+                Assert.Equal("Eight Hundred Dollars ", form.amntTxt.Text)
             End Sub)
     End Sub
 

@@ -12,9 +12,9 @@ Friend NotInheritable Class Ui
 
     ''' <summary>
     ''' The next modal dialogs get these answers, in order: a button's text ("Yes", "No", "OK",
-    ''' "Cancel") or the text typed into an input box; or, for one of the program's own windows
-    ''' shown modally, an Action(Of Form) that works it. A dialog with none queued gets OK, or else
-    ''' Cancel or No.
+    ''' "Cancel") or the text typed into an input box; or an Action(Of Form) that works the next
+    ''' window shown modally, one of the program's own or a library's dialog. A dialog with none
+    ''' queued gets OK, or else Cancel or No.
     ''' </summary>
     Friend Shared Sub Answer(ParamArray given As Object())
         For Each a As Object In given
@@ -155,19 +155,17 @@ Friend NotInheritable Class Ui
     Private Shared Sub AnswerDialog(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Not f.Visible Then Continue For
-            If f.GetType().Assembly Is GetType(Cheque_Printing__prototype.mainmenu).Assembly Then
-                If Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is Action(Of Form) Then
-                    ' A tick does not come again while its handler runs, so a timer of its own answers
-                    ' the dialogs that the window opens meanwhile.
-                    Using nested As New Windows.Forms.Timer With {.Interval = 50}
-                        AddHandler nested.Tick, AddressOf AnswerDialog
-                        nested.Start()
-                        CType(Answers.Dequeue(), Action(Of Form))(f)
-                    End Using
-                    Return
-                End If
-                Continue For
+            If Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is Action(Of Form) Then
+                ' A tick does not come again while its handler runs, so a timer of its own answers
+                ' the dialogs that the window opens meanwhile.
+                Using nested As New Windows.Forms.Timer With {.Interval = 50}
+                    AddHandler nested.Tick, AddressOf AnswerDialog
+                    nested.Start()
+                    CType(Answers.Dequeue(), Action(Of Form))(f)
+                End Using
+                Return
             End If
+            If f.GetType().Assembly Is GetType(Cheque_Printing__prototype.mainmenu).Assembly Then Continue For
             ' A dialog is answered from the tick after the one that first sees it, once it has set
             ' itself up.
             If Seen.Add(f) Then Continue For

@@ -48,6 +48,7 @@ Public Class VoucherAndReportTests
                 v.delete.PerformClick()
                 Assert.Empty(Ui.Column("SELECT pvID FROM pvrecord"))
                 Assert.Empty(Ui.Column("SELECT pvID FROM pvdt"))
+                Assert.Empty(Ui.Column("SELECT pvID FROM pvnote"))
                 Assert.Equal(0, v.pv_list_dg.Rows.Count)
             End Sub)
     End Sub
