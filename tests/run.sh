@@ -7,8 +7,10 @@ home=$(mktemp -d)
 # Windows Explorer's stand-in, found on the PATH as the program runs it.
 export PATH="$PWD/stubs/explorer:$PATH"
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net452/xunit.console.exe)
-# The printer's stand-in: the print dialogs that the tests cancel need a printer to be there.
+# The printer's stand-in: Mono shows its print dialogs only where a printer is set up.
 bash stubs/printer/start-printer.sh > "$home/printer.log" 2>&1
+# cups-pdf writes a printed cheque into ~/PDF of the user who printed it.
+export PRINTED_PDFS="$(getent passwd "$(id -un)" | cut -d: -f6)/PDF"
 # The licence server's stand-in, reached through http_proxy as the program runs it.
 mono stubs/LicenseServer/bin/Debug/net48/LicenseServer.exe 8642 > "$home/licence-server.log" &
 server=$!

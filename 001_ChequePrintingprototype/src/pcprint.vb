@@ -84,9 +84,15 @@ Public Class PCPrint
         MyBase.OnPrintPage(e)
         ' On a printer, libgdiplus places text in points but lines and text boxes in hundredths of
         ' an inch; drawing in points through a 0.72 scale puts both where Windows puts them.
+        ' libgdiplus counts every character as fitted when it measures on a printer's page, so there
+        ' the amount in words is measured on an image drawn to the same scale.
+        Dim measure As Graphics = e.Graphics
         If OnMono AndAlso Not PrintController.IsPreview Then
             e.Graphics.PageUnit = GraphicsUnit.Point
             e.Graphics.ScaleTransform(0.72F, 0.72F)
+            measure = Graphics.FromImage(New Bitmap(1, 1))
+            measure.PageUnit = GraphicsUnit.Point
+            measure.ScaleTransform(0.72F, 0.72F)
         End If
 
         Dim newfont As Font
@@ -174,22 +180,22 @@ Tag1:
             Dim linelimit As Integer = My.Settings.line
             Dim areatoppos2 As Integer = 0
 
-            ' Next adds 1 on top of the +1 below, so charPCAll runs one ahead per line and
-            ' charPCAll - flag1 is where the next line starts. Example: a first line of 4
-            ' characters leaves charPCAll at 6, so line two starts at 5, one character past the
-            ' first.
+            ' Next adds 1 on top of the +1 below, so charPCAll runs two ahead per line and
+            ' charPCAll - 2 * flag1 is where the next line starts. Example: a first line of 4
+            ' characters, its trailing space counted, leaves charPCAll at 6, so line two starts at
+            ' 4, right after the first.
             For charPCAll = 0 To texttoprint.Length
 
                 Dim Areamax As New RectangleF((My.Settings.area3X - offsettotext), (My.Settings.area3Y + slno * areatopwithspacing), My.Settings.area3L, PrinterFont.Height) 'textall single line
 
                 If flag1 = 0 Then
-                    e.Graphics.MeasureString(texttoprint.Substring(charPCAll), textfontsave, areasize, newSFr, textchars, linesFilled)
+                    measure.MeasureString(texttoprint.Substring(charPCAll), textfontsave, areasize, newSFr, textchars, linesFilled)
                 Else
                     ' slno counts the lines already placed, first line included, so at most
                     ' My.Settings.line lines are used.
                     If slno < linelimit Then
                         Dim Areamaxn As New RectangleF((My.Settings.nlineX - offsettotext), (My.Settings.nlineY + areatoppos2), My.Settings.nlineL, Width) 'amount
-                        e.Graphics.MeasureString(texttoprint.Substring(charPCAll - flag1), textfontsave, nareamax, newSFr, textchars, linesFilled)
+                        measure.MeasureString(texttoprint.Substring(charPCAll - 2 * flag1), textfontsave, nareamax, newSFr, textchars, linesFilled)
                         ' Each continuation line sits one gap lower. Example: area3Y 100 and
                         ' nlineY 130 put lines two, three and four at 130, 160 and 190.
                         areatoppos2 = areatoppos2 + (My.Settings.nlineY - My.Settings.area3Y)
@@ -225,15 +231,15 @@ Tag1:
             For charPCAll = 0 To texttoprint.Length
                 Dim Areamax As New RectangleF((My.Settings.area3X - offsettotext), (My.Settings.area3Y + slno * areatopwithspacing), My.Settings.area3L, PrinterFont.Height) 'textall single line
                 If flag1 = 0 Then
-                    e.Graphics.MeasureString(texttoprint.Substring(charPCAll), textfontsave, areasize, newSFr, textchars, linesFilled)
+                    measure.MeasureString(texttoprint.Substring(charPCAll), textfontsave, areasize, newSFr, textchars, linesFilled)
                     ' slno is 0 here, so the first line sits at area3Y.
                     e.Graphics.DrawString(texttoprint.Substring(charPCAll, textchars), textfontsave, Brushes.Black, Areamax, newSFr)
                 Else
                     ' The first pass ended only once the text fit, so no text is skipped here.
                     If slno < linelimit Then
                         Dim Areamaxn As New RectangleF((My.Settings.nlineX - offsettotext), (My.Settings.nlineY + areatoppos2), My.Settings.nlineL, Width) 'amount
-                        e.Graphics.MeasureString(texttoprint.Substring(charPCAll - flag1), textfontsave, nareamax, newSFr, textchars, linesFilled)
-                        e.Graphics.DrawString(texttoprint.Substring(charPCAll - flag1, textchars), textfontsave, Brushes.Black, Areamaxn, newSFr)
+                        measure.MeasureString(texttoprint.Substring(charPCAll - 2 * flag1), textfontsave, nareamax, newSFr, textchars, linesFilled)
+                        e.Graphics.DrawString(texttoprint.Substring(charPCAll - 2 * flag1, textchars), textfontsave, Brushes.Black, Areamaxn, newSFr)
                         areatoppos2 = areatoppos2 + (My.Settings.nlineY - My.Settings.area3Y)
                     End If
                 End If

@@ -125,6 +125,37 @@ Public Class MainWindowTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub APrintedChequeKeepsEachLineOfTheAmountInWordsWhole()
+        ' The printer's stand-in writes each printed cheque as a PDF into this folder (tests/run.sh).
+        Dim folder As String = Environment.GetEnvironmentVariable("PRINTED_PDFS")
+        Dim before As String() = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf"), {})
+        Ui.Run(
+            Sub()
+                Ui.AddBook("Book A", "100001", "100050")
+                Dim form As mainmenu = Ui.MainWindow()
+                FillCheque(form, "Tan Ah Kow Enterprise", "1234", "50")
+                form.strCheck.Checked = True
+                form.onlyCheck.Checked = True
+                Ui.Answer("OK")
+                form.saveprintbtn.PerformClick()
+            End Sub)
+
+        Dim text As String = ""
+        Dim limit As DateTime = DateTime.Now.AddSeconds(60)
+        Do Until text <> "" OrElse DateTime.Now > limit
+            Thread.Sleep(500)
+            Dim printed As String = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf").Except(before).FirstOrDefault(), Nothing)
+            If printed Is Nothing Then Continue Do
+            Dim pdftotext As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & printed & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            text = pdftotext.StandardOutput.ReadToEnd()
+            pdftotext.WaitForExit()
+        Loop
+        Dim lines As String() = text.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.Trim()).ToArray()
+        Assert.Contains("***One Thousand Two Hundred Thirty Four Dollars And Fifty Cents", lines)
+        Assert.Contains("Only ***", lines)
+    End Sub
+
     <Theory>
     <InlineData("", "1250", "000101", "Amount cannot be empty.")>
     <InlineData("Alice", "1250", "", "Cheque number cannot be empty.")>
