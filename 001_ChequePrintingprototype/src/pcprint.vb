@@ -180,10 +180,9 @@ Tag1:
             Dim linelimit As Integer = My.Settings.line
             Dim areatoppos2 As Integer = 0
 
-            ' Next adds 1 on top of the +1 below, so charPCAll runs two ahead per line and
-            ' charPCAll - 2 * flag1 is where the next line starts. Example: a first line of 4
-            ' characters, its trailing space counted, leaves charPCAll at 6, so line two starts at
-            ' 4, right after the first.
+            ' Next adds 1 per line, so charPCAll runs one ahead per line and charPCAll - flag1 is
+            ' where the next line starts. Example: a first line of 4 characters, its trailing space
+            ' counted, leaves charPCAll at 5, so line two starts at 4, right after the first.
             For charPCAll = 0 To texttoprint.Length
 
                 Dim Areamax As New RectangleF((My.Settings.area3X - offsettotext), (My.Settings.area3Y + slno * areatopwithspacing), My.Settings.area3L, PrinterFont.Height) 'textall single line
@@ -195,7 +194,7 @@ Tag1:
                     ' My.Settings.line lines are used.
                     If slno < linelimit Then
                         Dim Areamaxn As New RectangleF((My.Settings.nlineX - offsettotext), (My.Settings.nlineY + areatoppos2), My.Settings.nlineL, Width) 'amount
-                        measure.MeasureString(texttoprint.Substring(charPCAll - 2 * flag1), textfontsave, nareamax, newSFr, textchars, linesFilled)
+                        measure.MeasureString(texttoprint.Substring(charPCAll - flag1), textfontsave, nareamax, newSFr, textchars, linesFilled)
                         ' Each continuation line sits one gap lower. Example: area3Y 100 and
                         ' nlineY 130 put lines two, three and four at 130, 160 and 190.
                         areatoppos2 = areatoppos2 + (My.Settings.nlineY - My.Settings.area3Y)
@@ -209,8 +208,6 @@ Tag1:
                 flag1 = flag1 + 1
                 slno = slno + 1
                 charPCAll = charPCAll + textchars
-
-                charPCAll = charPCAll + 1
             Next
 
             ' Shown once, however many reductions were needed.
@@ -238,16 +235,14 @@ Tag1:
                     ' The first pass ended only once the text fit, so no text is skipped here.
                     If slno < linelimit Then
                         Dim Areamaxn As New RectangleF((My.Settings.nlineX - offsettotext), (My.Settings.nlineY + areatoppos2), My.Settings.nlineL, Width) 'amount
-                        measure.MeasureString(texttoprint.Substring(charPCAll - 2 * flag1), textfontsave, nareamax, newSFr, textchars, linesFilled)
-                        e.Graphics.DrawString(texttoprint.Substring(charPCAll - 2 * flag1, textchars), textfontsave, Brushes.Black, Areamaxn, newSFr)
+                        measure.MeasureString(texttoprint.Substring(charPCAll - flag1), textfontsave, nareamax, newSFr, textchars, linesFilled)
+                        e.Graphics.DrawString(texttoprint.Substring(charPCAll - flag1, textchars), textfontsave, Brushes.Black, Areamaxn, newSFr)
                         areatoppos2 = areatoppos2 + (My.Settings.nlineY - My.Settings.area3Y)
                     End If
                 End If
                 flag1 = flag1 + 1
                 slno = slno + 1
                 charPCAll = charPCAll + textchars
-
-                charPCAll = charPCAll + 1
             Next
         End If
 

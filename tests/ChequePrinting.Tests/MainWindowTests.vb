@@ -125,13 +125,18 @@ Public Class MainWindowTests
             End Sub)
     End Sub
 
-    <Fact>
-    Public Sub APrintedChequeKeepsEachLineOfTheAmountInWordsWhole()
+    ' The default profile takes the words on two lines; one of three short continuation lines
+    ' puts "***" alone on the third.
+    <Theory>
+    <InlineData(2, 450, "Only ***")>
+    <InlineData(3, 40, "Only|***")>
+    Public Sub APrintedChequeKeepsEachLineOfTheAmountInWordsWhole(ByVal lines As Integer, ByVal length As Integer, ByVal rest As String)
         ' The printer's stand-in writes each printed cheque as a PDF into this folder (tests/run.sh).
         Dim folder As String = Environment.GetEnvironmentVariable("PRINTED_PDFS")
         Dim before As String() = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf"), {})
         Ui.Run(
             Sub()
+                Ui.Sql("UPDATE settingprofile SET line = @p0, NlineL = @p1", lines, length)
                 Ui.AddBook("Book A", "100001", "100050")
                 Dim form As mainmenu = Ui.MainWindow()
                 FillCheque(form, "Tan Ah Kow Enterprise", "1234", "50")
@@ -151,9 +156,8 @@ Public Class MainWindowTests
             text = pdftotext.StandardOutput.ReadToEnd()
             pdftotext.WaitForExit()
         Loop
-        Dim lines As String() = text.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.Trim()).ToArray()
-        Assert.Contains("***One Thousand Two Hundred Thirty Four Dollars And Fifty Cents", lines)
-        Assert.Contains("Only ***", lines)
+        Dim shown As String = String.Join("|", text.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.Trim()))
+        Assert.Contains("|***One Thousand Two Hundred Thirty Four Dollars And Fifty Cents|" & rest & "|", shown)
     End Sub
 
     <Theory>
