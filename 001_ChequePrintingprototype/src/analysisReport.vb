@@ -88,8 +88,8 @@ Public Class analysisReport
 
         If alltimechk.Checked = False Then
             ' Both ends use Value.Date, so the time part is dropped. The dates are turned into
-            ' text in the current culture's date format.
-            dateCombine = " " & datecom & " BETWEEN '" & fromDT.Value.Date & "' AND '" & toDT.Value.Date & "' "
+            ' text in the culture-independent yyyy-MM-dd format.
+            dateCombine = " " & datecom & " BETWEEN '" & fromDT.Value.Date.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture) & "' AND '" & toDT.Value.Date.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture) & "' "
             count += 2
         End If
         Select Case count
@@ -121,9 +121,12 @@ Public Class analysisReport
         report_define(sqlStr)
         connection.ConnectionString = strcon
         connection.Open()
-        Dim sdahistory As New SqlCeDataAdapter(sqlStr, connection) ' change to the new string depending on choices
-        sdahistory.Fill(historyDS, "history_record")
-        connection.Close()
+        Try
+            Dim sdahistory As New SqlCeDataAdapter(sqlStr, connection) ' change to the new string depending on choices
+            sdahistory.Fill(historyDS, "history_record")
+        Finally
+            connection.Close()
+        End Try
 
         Dim parameters As New List(Of ReportParameter)
 
