@@ -6,6 +6,7 @@ Public Class chequebooksetting
     Dim firstpage = 0
     Dim lastpage = 0
     Dim disablemsg As Integer
+    Dim saveDeclined As Boolean
 
 #Region "2nd page"
     Protected Overrides ReadOnly Property CreateParams() As CreateParams
@@ -42,9 +43,12 @@ Public Class chequebooksetting
 
     Private Sub svBtn_Click(sender As System.Object, e As System.EventArgs) Handles svBtn.Click
         If save_validation() Then
+            saveDeclined = False
             update_cheBook()
-            mainmenu.Form1_Load(Me, New System.EventArgs)
-            Me.Close()
+            If Not saveDeclined Then
+                mainmenu.Form1_Load(Me, New System.EventArgs)
+                Me.Close()
+            End If
         End If
     End Sub
 
@@ -60,6 +64,7 @@ Public Class chequebooksetting
                 KcdKeepNo = 0
             Else
                 ' Answering No leaves the database row unchanged.
+                saveDeclined = True
                 Exit Sub
             End If
         Else
@@ -86,55 +91,58 @@ Public Class chequebooksetting
         disablemsg = 1
         Dim rcdSet As New SqlCeConnection
         Dim rcdSetCmd As SqlCeCommand
-        Dim rcdGT As SqlCeDataReader
+        Dim rcdGT As SqlCeDataReader = Nothing
         Dim rcdSelectst As String
 
         rcdSet.ConnectionString = "Data Source=|DataDirectory|\history_record_set.sdf"
         rcdSelectst = "SELECT * FROM bankche where cheBook = @cheBook"
         rcdSet.Open()
+        Try
 
-        rcdSetCmd = New SqlCeCommand(rcdSelectst, rcdSet)
-        rcdSetCmd.Parameters.AddWithValue("@cheBook", chebookCB.Text)
-        rcdGT = rcdSetCmd.ExecuteReader()
-        ' If no row matches, firstpage and lastpage keep the values from the previously selected
-        ' book.
-        If rcdGT.Read Then
-            ' Columns are read by position from SELECT *, so this relies on the bankche column
-            ' order: layout at 1, next number at 2, last number at 3. If the stored layout is not
-            ' in the list, FindStringExact returns -1 and the selection is cleared.
-            PrintProfileCB.SelectedIndex = PrintProfileCB.FindStringExact(rcdGT(1).ToString)
-            firstpage = rcdGT(2).ToString
-            lastpage = rcdGT(3).ToString
-        End If
+            rcdSetCmd = New SqlCeCommand(rcdSelectst, rcdSet)
+            rcdSetCmd.Parameters.AddWithValue("@cheBook", chebookCB.Text)
+            rcdGT = rcdSetCmd.ExecuteReader()
+            ' If no row matches, firstpage and lastpage keep the values from the previously selected
+            ' book.
+            If rcdGT.Read Then
+                ' Columns are read by position from SELECT *, so this relies on the bankche column
+                ' order: layout at 1, next number at 2, last number at 3. If the stored layout is not
+                ' in the list, FindStringExact returns -1 and the selection is cleared.
+                PrintProfileCB.SelectedIndex = PrintProfileCB.FindStringExact(rcdGT(1).ToString)
+                firstpage = rcdGT(2).ToString
+                lastpage = rcdGT(3).ToString
+            End If
 
-        ' A next and last number of 0 means numbering is off, which is what update_cheBook stores
-        ' when the box is unchecked.
-        If firstpage = 0 And lastpage = 0 Then
-            nextNo.Text = "-"
-            lastNo.Text = "-"
-            nextNo.Enabled = False
-            lastNo.Enabled = False
-            Label3.Enabled = False
-            Label3.Font = New Font("Microsoft Sans Serif", 8.25!)
-            lbl.Enabled = False
-            lbl.Font = New Font("Microsoft Sans Serif", 8.25!)
-            autoInc.Checked = False
-        Else
-            autoInc.Checked = True
-            nextNo.Enabled = True
-            lastNo.Enabled = True
-            Label3.Enabled = True
-            lbl.Enabled = True
-            nextNo.Text = firstpage
-            lastNo.Text = lastpage
-            Label3.Enabled = True
-            Label3.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Bold)
-            lbl.Enabled = True
-            lbl.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Bold)
-        End If
-        rcdGT.Close()
-        rcdSet.Close()
-        disablemsg = 0
+            ' A next and last number of 0 means numbering is off, which is what update_cheBook stores
+            ' when the box is unchecked.
+            If firstpage = 0 And lastpage = 0 Then
+                nextNo.Text = "-"
+                lastNo.Text = "-"
+                nextNo.Enabled = False
+                lastNo.Enabled = False
+                Label3.Enabled = False
+                Label3.Font = New Font("Microsoft Sans Serif", 8.25!)
+                lbl.Enabled = False
+                lbl.Font = New Font("Microsoft Sans Serif", 8.25!)
+                autoInc.Checked = False
+            Else
+                autoInc.Checked = True
+                nextNo.Enabled = True
+                lastNo.Enabled = True
+                Label3.Enabled = True
+                lbl.Enabled = True
+                nextNo.Text = firstpage
+                lastNo.Text = lastpage
+                Label3.Enabled = True
+                Label3.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Bold)
+                lbl.Enabled = True
+                lbl.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Bold)
+            End If
+        Finally
+            If rcdGT IsNot Nothing Then rcdGT.Close()
+            rcdSet.Close()
+            disablemsg = 0
+        End Try
     End Sub
 
     Private Sub initialize_chebook()
@@ -222,7 +230,7 @@ Public Class chequebooksetting
     Function save_validation() As Boolean
         ' "-" is the placeholder written whenever numbering is disabled, so it counts as missing
         ' here.
-        If autoInc.Checked And (nextNo.Text = "-" Or nextNo.Text = "0" Or lastNo.Text = "-" Or lastNo.Text = "0") Then 'ensure auto increase cheq number valid
+        If autoInc.Checked And (nextNo.Text = "-" Or nextNo.Text = "0" Or nextNo.Text = "" Or lastNo.Text = "-" Or lastNo.Text = "0" Or lastNo.Text = "") Then 'ensure auto increase cheq number valid
             MsgBox("Invalid cheque Number.", MsgBoxStyle.Exclamation)
             Return False
         End If

@@ -74,12 +74,34 @@ Public Class BookAndQueueTests
                 Dim form As mainmenu = Ui.MainWindow()
                 form.ToolStripMenuItem1.PerformClick()
                 Dim setting As chequebooksetting = Cheque_Printing__prototype.My.MyProject.Forms.chequebooksetting
-                Ui.Answer("Yes", "Yes")
+                ' Answering No to the warning keeps the window open and the book unchanged.
+                Ui.Answer("Yes", "No")
                 setting.autoInc.Checked = False
+                setting.svBtn.PerformClick()
+                Assert.True(setting.Visible)
+                Assert.Equal({"Book A", "default", "000101", "000150"}, Ui.Sql("SELECT * FROM bankche").Rows(0).ItemArray)
+
+                Ui.Answer("Yes")
                 setting.svBtn.PerformClick()
 
                 Assert.Contains("You are not setting up your cheque cheque number. This will disable cheque number auto increment, Do you wish to continue? ", Ui.Messages)
                 Assert.Equal({"Book A", "default", "0", "0"}, Ui.Sql("SELECT * FROM bankche").Rows(0).ItemArray)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ABlankChequeNumberIsRefused()
+        Ui.Run(
+            Sub()
+                Ui.AddBook("Book A", "000101", "000150")
+                Dim form As mainmenu = Ui.MainWindow()
+                form.ToolStripMenuItem1.PerformClick()
+                Dim setting As chequebooksetting = Cheque_Printing__prototype.My.MyProject.Forms.chequebooksetting
+                setting.nextNo.Text = ""
+                setting.svBtn.PerformClick()
+
+                Assert.Contains("Invalid cheque Number.", Ui.Messages)
+                Assert.Equal({"Book A", "default", "000101", "000150"}, Ui.Sql("SELECT * FROM bankche").Rows(0).ItemArray)
             End Sub)
     End Sub
 
