@@ -57,9 +57,9 @@ Partial Public Class mainmenu
         Dim cnt = 0
         Dim newprintate As String
         Dim subvar As String
-        ' The whole and cent boxes are joined before parsing, so an empty or non-numeric box makes
-        ' Double.Parse throw.
-        Dim money As String = amntInDTxt.Text + "." + centInDTxt.Text
+        ' The whole and cent boxes are joined before parsing, cents padded to two digits, so a
+        ' non-numeric box makes Double.Parse throw.
+        Dim money As String = amntInDTxt.Text + "." + centInDTxt.Text.PadLeft(2, "0"c)
         Dim moneynum As Double = Double.Parse(money)
 
         Priew.PrinterFont = My.Settings.font
@@ -179,9 +179,9 @@ Partial Public Class mainmenu
         cmd.Parameters.AddWithValue("@profileName", Convert.ToString(profile))
         Dim reader As SqlCeDataReader = cmd.ExecuteReader()
 
-        ' If no profile row matches, the locals keep their defaults (zeros and Nothing for the
-        ' font text) and those are still written to the settings below.
-        If reader.Read() Then
+        ' If no profile row matches, the settings keep the values they hold.
+        Dim found As Boolean = reader.Read()
+        If found Then
 
             ' Columns are read by position, 1 to 24 with 15 skipped, so the settingprofile column
             ' order must stay as it is.
@@ -224,6 +224,7 @@ Partial Public Class mainmenu
 
         scConnection.Close()
         reader.Close()
+        If Not found Then Exit Sub
 
         My.Settings.spacing = spacing
         My.Settings.line = Paypeople
@@ -370,7 +371,7 @@ Partial Public Class mainmenu
         modI = tmp.Substring(tmpv, tmp.Length - tmpv)
         thousand_digi_converter(modI, mod1000)
         If mod1000 = "" Then
-            numeric = numeric + " Million "
+            numeric = numeric + "Million "
         ElseIf modI.ToString.Length = 3 Then
             If modI.ToString.Substring(1, 2) = "00" Then
                 numeric = numeric + "Million " + mod1000
@@ -572,6 +573,7 @@ Partial Public Class mainmenu
         End If
 
         reader.Close()
+        scConnection.Close()
 
         ' "next" and "back" step from the shown number, skipping numbers already in
         ' history_record; any other state starts from column 2's number and takes the first unused
@@ -696,9 +698,13 @@ Partial Public Class mainmenu
         ' CheNoTxt.
         If reader.Read() Then
             If reader.IsDBNull(0) = False Then
+                reader.Close()
+                scConnection.Close()
                 Return False
             End If
         End If
+        reader.Close()
+        scConnection.Close()
         Return True
     End Function
 
@@ -723,7 +729,7 @@ Partial Public Class mainmenu
         Dim created As Date = Date.ParseExact(Today.ToString("dd/MM/yyyy"), "dd/MM/yyyy", Nothing)
 
 
-        Dim tmpamnt As String = amntInDTxt.Text + "." + centInDTxt.Text
+        Dim tmpamnt As String = amntInDTxt.Text + "." + centInDTxt.Text.PadLeft(2, "0"c)
         Dim amnt As Double = Double.Parse(tmpamnt)
         Dim cbconnection As New SqlCeConnection()
         Dim SKL As String

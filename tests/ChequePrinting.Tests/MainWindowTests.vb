@@ -58,6 +58,7 @@ Public Class MainWindowTests
     <InlineData("7000", "Seven Thousand Dollars ")>
     <InlineData("120019", "One Hundred Twenty Thousand Nineteen Dollars ")>
     <InlineData("2005000", "Two Million Five Thousand Dollars ")>
+    <InlineData("2000000", "Two Million Dollars ")>
     Public Sub AmountInWordsAcrossTheDigitCounts(ByVal digits As String, ByVal words As String)
         Ui.Run(
             Sub()
