@@ -22,7 +22,7 @@ Partial Public Class mainmenu
         Dim cn As New SqlCeConnection
         cn.ConnectionString = "Data Source=|DataDirectory|\history_record_set.sdf"
         ' Deleted rows are chosen by a pattern in the cheBook text, not by a flag column.
-        strsql = "SELECT * FROM history_record WHERE cheBook LIKE '% [Deleted] %' "
+        strsql = "SELECT * FROM history_record WHERE cheBook LIKE '% [[]Deleted] %' "
         cn.Open()
         Dim da As New SqlCeDataAdapter(strsql, cn)
         da.Fill(ds3, "deleted")
@@ -40,9 +40,9 @@ Partial Public Class mainmenu
         Dim chedate1 As Date = Date.ParseExact(CheDate.Value.ToString("dd/MM/yyyy"), "dd/MM/yyyy", Nothing)
         Dim newYmd As String = Date.Today.ToString("dd/MM/yyyy")
         Dim today As Date = Date.ParseExact(newYmd, "dd/MM/yyyy", Nothing)
-        ' Whole and cent fields are joined with a point, so cents "5" means 50 cents. For example,
-        ' "1250" and "5" give 1250.5.
-        Dim amnt As Double = Double.Parse(amntInDTxt.Text + "." + centInDTxt.Text)
+        ' Whole and cent fields are joined with a point, with cents padded to two digits, so cents
+        ' "5" means 5 cents. For example, "1250" and "5" give 1250.05.
+        Dim amnt As Double = Double.Parse(amntInDTxt.Text + "." + centInDTxt.Text.PadLeft(2, "0"c))
 
         'text
         Dim amntchar As String = Format(amnt, "Standard")
@@ -227,6 +227,7 @@ Partial Public Class mainmenu
             chequebooksetting.ShowDialog()
         Else
             MsgBox("Cheque book already existed, please enter different name. ")
+            cn.Close()
         End If
         datareader.Close()
     End Sub

@@ -1,7 +1,7 @@
 ' Stand-in for SQL Server Compact (System.Data.SqlServerCe), which cannot be had on Linux.
 ' Only the classes and members that the program calls. The work is handed on to SQLite through
 ' Mono.Data.Sqlite; this file opens the .sdf file and gives SQLite's columns of type DATETIME the
-' date semantics that SQL Server Compact has.
+' date semantics that SQL Server Compact has, and LIKE its [ ] sets.
 
 ''' <summary>
 ''' A connection to the database file named by Data Source. |DataDirectory| is the AppDomain's
@@ -171,4 +171,26 @@ Public NotInheritable Class SqlCeTransaction
     Public Overrides Sub Rollback()
         Inner.Rollback()
     End Sub
+End Class
+
+''' <summary>
+''' SQL Server Compact's LIKE, which SQLite then calls for every LIKE: % and _ as in SQLite, [abc]
+''' or [a-c] one character of the set, [^abc] one outside it, letters in either case.
+''' </summary>
+<SqliteFunction(Name:="like", Arguments:=2, FuncType:=FunctionType.Scalar)>
+Public NotInheritable Class SqlCeLike
+    Inherits SqliteFunction
+
+    ''' <summary>SQLite hands the pattern first and the text second.</summary>
+    Public Overrides Function Invoke(ByVal args() As Object) As Object
+        If IsDBNull(args(0)) OrElse IsDBNull(args(1)) Then Return DBNull.Value
+        Dim pattern As String = Regex.Replace(CStr(args(0)), "\[(\^?)([^\]]*)\]|%|_|[^%_\[]+|\[",
+            Function(m As Match) As String
+                If m.Value = "%" Then Return ".*"
+                If m.Value = "_" Then Return "."
+                If m.Groups(2).Success Then Return "[" & m.Groups(1).Value & Regex.Escape(m.Groups(2).Value) & "]"
+                Return Regex.Escape(m.Value)
+            End Function)
+        Return If(Regex.IsMatch(CStr(args(1)), "\A" & pattern & "\z", RegexOptions.IgnoreCase Or RegexOptions.Singleline), 1, 0)
+    End Function
 End Class
