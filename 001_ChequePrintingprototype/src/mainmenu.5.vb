@@ -138,18 +138,20 @@ Partial Public Class mainmenu
 
 
 
+    Private ReadOnly helpFont As New Font("Arial", 14)
+
     Private Sub TextForm_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles TextForm.Paint
         Dim textBrush As Brush = Brushes.OrangeRed
 
-        e.Graphics.DrawString("▲Step 1. Setup your cheque paper layout.", New Font("Arial", 14), textBrush, _
+        e.Graphics.DrawString("▲Step 1. Setup your cheque paper layout.", helpFont, textBrush, _
                               Panel6.PointToScreen(New Point(160, 28)))
-        e.Graphics.DrawString("▼Step 2. Add your cheque book.", New Font("Arial", 14), textBrush, _
+        e.Graphics.DrawString("▼Step 2. Add your cheque book.", helpFont, textBrush, _
                               Panel6.PointToScreen(New Point(2, -19)))
-        e.Graphics.DrawString("▲Step 3. Select your cheque book.", New Font("Arial", 14), textBrush, _
+        e.Graphics.DrawString("▲Step 3. Select your cheque book.", helpFont, textBrush, _
                             bankche_CB.PointToScreen(New Point(0, 20)))
-        e.Graphics.DrawString("▼Step 4. Fill up your cheque.", New Font("Arial", 14), textBrush, _
+        e.Graphics.DrawString("▼Step 4. Fill up your cheque.", helpFont, textBrush, _
                             paytoCB.PointToScreen(New Point(50, -20)))
-        e.Graphics.DrawString("▼Step 5. Save and print your cheque.", New Font("Arial", 14), textBrush, _
+        e.Graphics.DrawString("▼Step 5. Save and print your cheque.", helpFont, textBrush, _
                             saveprintbtn.PointToScreen(New Point(20, -20)))
 
 
@@ -212,10 +214,13 @@ Partial Public Class mainmenu
     End Sub
 
     Private Sub centInDTxt_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles centInDTxt.Leave
+        Dim cents As Integer
         If centInDTxt.Text = "" Or centInDTxt.Text = " " Or centInDTxt.Text = " " Then
             centInDTxt.Text = "00"
+        ElseIf Integer.TryParse(centInDTxt.Text, cents) Then
+            centInDTxt.Text = cents.ToString("D2")
         Else
-            centInDTxt.Text = Integer.Parse(centInDTxt.Text).ToString("D2")
+            centInDTxt.Text = "00"
         End If
     End Sub
 
