@@ -74,44 +74,47 @@ Public Class printque
                 Sqlconn.Open()
                 Dim keepalllines As SqlCeDataReader = sqlcmd.ExecuteReader
 
-                ' A row whose cheque book has no bankche entry is skipped without any message.
-                If keepalllines.Read Then
-                    ' Setprintprofile saves the profile into My.Settings, and the paper size and
-                    ' font below are read back from there, so it must run first.
-                    Setprintprofile(keepalllines(0).ToString)
+                Try
+                    ' A row whose cheque book has no bankche entry is skipped without any message.
+                    If keepalllines.Read Then
+                        ' Setprintprofile saves the profile into My.Settings, and the paper size and
+                        ' font below are read back from there, so it must run first.
+                        Setprintprofile(keepalllines(0).ToString)
 
-                    ' PaperSize takes width then height, so CsizeY is the width and CsizeX the
-                    ' height here, with the page also set to landscape.
-                    MyPrintingObj.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("cheque", My.Settings.CsizeY, My.Settings.CsizeX)
-                    MyPrintingObj.PrinterFont = My.Settings.font
-                    ' Cells 7 to 10 are the hidden t1 to t4 columns. These indexes follow the
-                    ' designer's column order.
-                    MyPrintingObj.TextToPrint = DataGridView1.Rows(i).Cells(7).Value.ToString
-                    MyPrintingObj.TextToPrint2 = DataGridView1.Rows(i).Cells(8).Value.ToString
-                    MyPrintingObj.TextToPrint3 = DataGridView1.Rows(i).Cells(9).Value.ToString
-                    MyPrintingObj.TextToPrint4 = DataGridView1.Rows(i).Cells(10).Value.ToString
+                        ' PaperSize takes width then height, so CsizeY is the width and CsizeX the
+                        ' height here, with the page also set to landscape.
+                        MyPrintingObj.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("cheque", My.Settings.CsizeY, My.Settings.CsizeX)
+                        MyPrintingObj.PrinterFont = My.Settings.font
+                        ' Cells 7 to 10 are the hidden t1 to t4 columns. These indexes follow the
+                        ' designer's column order.
+                        MyPrintingObj.TextToPrint = DataGridView1.Rows(i).Cells(7).Value.ToString
+                        MyPrintingObj.TextToPrint2 = DataGridView1.Rows(i).Cells(8).Value.ToString
+                        MyPrintingObj.TextToPrint3 = DataGridView1.Rows(i).Cells(9).Value.ToString
+                        MyPrintingObj.TextToPrint4 = DataGridView1.Rows(i).Cells(10).Value.ToString
 
-                    PrintDialog1.Document = MyPrintingObj      'Set the dialog object
+                        PrintDialog1.Document = MyPrintingObj      'Set the dialog object
 
-                    ' The print dialog is shown until the user confirms it once. Later rows reuse
-                    ' those printer settings. While it stays cancelled, each row still gets the
-                    ' message but nothing prints.
-                    If s = 0 Then
-                        If PrintDialog1.ShowDialog() = DialogResult.OK Then      'Show the dialog
-                            s = 1
+                        ' The print dialog is shown until the user confirms it once. Later rows reuse
+                        ' those printer settings. While it stays cancelled, each row still gets the
+                        ' message but nothing prints.
+                        If s = 0 Then
+                            If PrintDialog1.ShowDialog() = DialogResult.OK Then      'Show the dialog
+                                s = 1
+                            End If
                         End If
+
+                        MsgBox("Please insert Cheque paper No. " & DataGridView1.Rows(i).Cells(2).Value.ToString) 'Show the message
+
+                        If s = 1 Then
+                            MyPrintingObj.PrinterSettings = PrintDialog1.PrinterSettings  'Set the settings of the dialog
+                            MyPrintingObj.Print()                               'Begin printing
+                        End If
+
                     End If
-
-                    MsgBox("Please insert Cheque paper No. " & DataGridView1.Rows(i).Cells(2).Value.ToString) 'Show the message
-
-                    If s = 1 Then
-                        MyPrintingObj.PrinterSettings = PrintDialog1.PrinterSettings  'Set the settings of the dialog
-                        MyPrintingObj.Print()                               'Begin printing
-                    End If
-
-                    Sqlconn.Close()
+                Finally
                     keepalllines.Close()
-                End If
+                    Sqlconn.Close()
+                End Try
 
             End If
         Next
@@ -162,7 +165,8 @@ Public Class printque
         Dim cmd As New SqlCeCommand(ccmd, Sqlconn)
         cmd.Parameters.AddWithValue("@profileName", profile)
         Dim keepallLines As SqlCeDataReader = cmd.ExecuteReader
-        If keepallLines.Read Then
+        Dim found As Boolean = keepallLines.Read
+        If found Then
             ' The fields are read by position, because the query uses SELECT *. Positions 0 and 15
             ' are not read. Reordering the table's columns shifts every value.
             area3x = keepallLines(1)
@@ -191,9 +195,9 @@ Public Class printque
         End If
         Sqlconn.Close()
         keepallLines.Close()
+        If Not found Then Exit Sub
 
-        ' If no profile row matched, the Integer fields are still 0 and these zeros are saved
-        ' anyway.
+        ' Only reached when a profile row matched, so the saved values come from that row.
         My.Settings.line = line
         My.Settings.nlineL = nlineL
         My.Settings.nlineX = nlineX
