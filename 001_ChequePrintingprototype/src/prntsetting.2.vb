@@ -56,12 +56,13 @@ Partial Public Class prntsetting
         picChange = 0
         ' An empty newpic means no new picture was chosen, so there is no file to remove.
         If newpic <> "" Then
-            ' Delete errors are swallowed and the delete is retried for as long as the file
-            ' exists. The click does not return until the file is gone.
+            ' Delete errors are swallowed and the delete stops at the first error, so the
+            ' click returns even if the file cannot be removed.
             While System.IO.File.Exists(newpic)
                 Try
                     System.IO.File.Delete(newpic)
                 Catch ex As Exception
+                    Exit While
                 End Try
             End While
         End If
@@ -86,12 +87,12 @@ Partial Public Class prntsetting
 
     Private Sub amnttxtX_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles amnttxtX.ValueChanged
         amntTxt.Left = amnttxtX.Value
-        amnttxtX.Refresh()
+        amntTxt.Refresh()
     End Sub
 
     Private Sub amnttxtY_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles amnttxtY.ValueChanged
         amntTxt.Top = amnttxtY.Value
-        amnttxtY.Refresh()
+        amntTxt.Refresh()
     End Sub
 
     Private Sub dateX_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dateX.ValueChanged
