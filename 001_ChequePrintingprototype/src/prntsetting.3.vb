@@ -295,39 +295,42 @@ Partial Public Class prntsetting
 
         ' Columns are read by ordinal, so the column order of settingprofile must match this list.
         ' With no matching row, every field keeps the value from the profile read before.
-        If mReader.Read Then
-            profile = CStr(mReader(0))
-            Ax = CInt(mReader(1))
-            Ay = CInt(mReader(2))
-            A2x = CInt(mReader(3))
-            A2y = CInt(mReader(4))
-            A3x = CInt(mReader(5))
-            A3y = CInt(mReader(6))
-            A4x = CInt(mReader(7))
-            A4y = CInt(mReader(8))
-            Cx = CInt(mReader(9))
-            Cy = CInt(mReader(10))
-            A1L = CInt(mReader(11))
-            A3L = CInt(mReader(12))
-            fonts = CStr(mReader(13))
-            dateformat = CStr(mReader(14))
+        Try
+            If mReader.Read Then
+                profile = CStr(mReader(0))
+                Ax = CInt(mReader(1))
+                Ay = CInt(mReader(2))
+                A2x = CInt(mReader(3))
+                A2y = CInt(mReader(4))
+                A3x = CInt(mReader(5))
+                A3y = CInt(mReader(6))
+                A4x = CInt(mReader(7))
+                A4y = CInt(mReader(8))
+                Cx = CInt(mReader(9))
+                Cy = CInt(mReader(10))
+                A1L = CInt(mReader(11))
+                A3L = CInt(mReader(12))
+                fonts = CStr(mReader(13))
+                dateformat = CStr(mReader(14))
 
-            picture = CStr(mReader(15))
-            line = CStr(mReader(16))
-            lineX = CStr(mReader(17))
-            lineY = CStr(mReader(18))
-            LineL = CStr(mReader(19))
-            brX = CInt(mReader(20))
-            brY = CInt(mReader(21))
-            acpX = CInt(mReader(22))
-            acpY = CInt(mReader(23))
-            dspace = CInt(mReader(24))
-            ' FindStringExact returns -1 for a name not in the list, and that leaves nothing
-            ' selected.
-            profileCb.SelectedIndex = profileCb.FindStringExact(profile)
-        End If
-        creader.Close()
-        mReader.Close()
+                picture = CStr(mReader(15))
+                line = CStr(mReader(16))
+                lineX = CStr(mReader(17))
+                lineY = CStr(mReader(18))
+                LineL = CStr(mReader(19))
+                brX = CInt(mReader(20))
+                brY = CInt(mReader(21))
+                acpX = CInt(mReader(22))
+                acpY = CInt(mReader(23))
+                dspace = CInt(mReader(24))
+                ' FindStringExact returns -1 for a name not in the list, and that leaves nothing
+                ' selected.
+                profileCb.SelectedIndex = profileCb.FindStringExact(profile)
+            End If
+        Finally
+            mReader.Close()
+            creader.Close()
+        End Try
 
 
     End Sub
@@ -421,9 +424,14 @@ Partial Public Class prntsetting
             ' message and leaves no background.
             Try
                 Dim filestr1 As New System.IO.FileStream(picture, IO.FileMode.Open, IO.FileAccess.Read)
-                chequeshape.BackgroundImage = Image.FromStream(filestr1)
-                chequeshape.BackgroundImageLayout = ImageLayout.Stretch
-                filestr1.Close()
+                Try
+                    Using img As Image = Image.FromStream(filestr1)
+                        chequeshape.BackgroundImage = New Bitmap(img)
+                    End Using
+                    chequeshape.BackgroundImageLayout = ImageLayout.Stretch
+                Finally
+                    filestr1.Close()
+                End Try
             Catch ex As Exception
                 MsgBox("Image Not found!")
                 chequeshape.BackgroundImage = Nothing
@@ -583,8 +591,11 @@ Partial Public Class prntsetting
         mycommand.Parameters.AddWithValue("@datespacing", CStr(Integer.Parse(spacingL.Text)))
         mycommand.Parameters.AddWithValue("@profileName", profileCb.Text)
         myConnection.Open()
-        mycommand.ExecuteNonQuery()
-        myConnection.Close()
+        Try
+            mycommand.ExecuteNonQuery()
+        Finally
+            myConnection.Close()
+        End Try
 
         dropboxload()
         ' Restores the selection by name after the list is rebound.
@@ -605,7 +616,7 @@ Partial Public Class prntsetting
                 Try
                     System.IO.File.Delete(imgstr)
                 Catch ex As Exception
-
+                    Exit While
                 End Try
 
             End While
@@ -640,11 +651,11 @@ Partial Public Class prntsetting
 
         MsgBox("Saved")
         If imgstr <> "" Then
-            While System.IO.File.Exists(newpic)
+            While System.IO.File.Exists(imgstr)
                 Try
-                    System.IO.File.Delete(newpic)
+                    System.IO.File.Delete(imgstr)
                 Catch ex As Exception
-
+                    Exit While
                 End Try
             End While
         End If
