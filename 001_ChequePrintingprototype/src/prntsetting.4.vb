@@ -43,13 +43,13 @@ Partial Public Class prntsetting
                 chequeshape.Refresh()
                 Dim filename As String = picture
                 If filename <> "" Then
-                    ' This retries until the file no longer exists, ignoring any exception, so it
-                    ' returns only once the delete has succeeded.
+                    ' This tries the delete once; if it throws, the exception is ignored and the
+                    ' file is left in place.
                     Do Until File.Exists(filename) = False
                         Try
                             File.Delete(filename)
                         Catch ex As Exception
-
+                            Exit Do
                         End Try
                     Loop
                 End If
@@ -71,7 +71,7 @@ Partial Public Class prntsetting
                 Try
                     File.Delete(newpic)
                 Catch ex As Exception
-
+                    Exit Do
                 End Try
             Loop
         End If
@@ -274,7 +274,9 @@ Partial Public Class prntsetting
         If newpic <> "" Then
             Dim fstream As New System.IO.FileStream(newpic, IO.FileMode.Open, IO.FileAccess.Read)
 
-            chequeshape.BackgroundImage = Image.FromStream(fstream)
+            Using img As Image = Image.FromStream(fstream)
+                chequeshape.BackgroundImage = New Bitmap(img)
+            End Using
 
             fstream.Close()
             chequeshape.Refresh()
@@ -509,19 +511,21 @@ Partial Public Class prntsetting
         TextForm.Opacity = 0.99
         Timer1.Start()
     End Sub
+    Private ReadOnly helpFont As New Font("Arial", 14)
+
     Private Sub TextForm_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles TextForm.Paint
 
         Dim myBrush As Brush
         myBrush = Brushes.OrangeRed
         ' The positions are screen coordinates 17 px above each control's top-left, so each step
         ' label sits just above its control.
-        e.Graphics.DrawString("▼Step 1. Select your cheque image.", New Font("Arial", 14), myBrush, Button7.PointToScreen(New Point(0, -17)))
+        e.Graphics.DrawString("▼Step 1. Select your cheque image.", helpFont, myBrush, Button7.PointToScreen(New Point(0, -17)))
 
-        e.Graphics.DrawString("▼Step 2. Drag and drop to set up your printing area", New Font("Arial", 14), myBrush, nameTxt.PointToScreen(New Point(0, -17)))
+        e.Graphics.DrawString("▼Step 2. Drag and drop to set up your printing area", helpFont, myBrush, nameTxt.PointToScreen(New Point(0, -17)))
 
-        e.Graphics.DrawString("▼Step 3.(Optional)Set Multiline of your amount printing area.", New Font("Arial", 14), myBrush, multiLine.PointToScreen(New Point(0, -17)))
+        e.Graphics.DrawString("▼Step 3.(Optional)Set Multiline of your amount printing area.", helpFont, myBrush, multiLine.PointToScreen(New Point(0, -17)))
 
-        e.Graphics.DrawString("▼Step 4. Set your printing area length", New Font("Arial", 14), myBrush, payto_L.PointToScreen(New Point(0, -17)))
+        e.Graphics.DrawString("▼Step 4. Set your printing area length", helpFont, myBrush, payto_L.PointToScreen(New Point(0, -17)))
     End Sub
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         TextForm.Opacity -= 0.007
