@@ -53,17 +53,20 @@ Public Class report
         ' ADO.NET resolves |DataDirectory| to the application's data directory.
         conn.ConnectionString = "Data Source=|DataDirectory|\history_record_set.sdf"
         conn.Open()
-        da = New SqlCeDataAdapter(sql, conn)
-        da.Fill(ds, "table")
-        ' Columns are read by position, so the table must keep the order cheque number, payee,
-        ' amount, date.
-        For i As Integer = 0 To ds.Tables(("table")).Rows.Count - 1
-            chenolist.Add(ds.Tables("table").Rows(i).Item(0))
-            payeelist.Add(ds.Tables("table").Rows(i).Item(1))
-            amountlist.Add(ds.Tables("table").Rows(i).Item(2))
-            chedatelist.Add(ds.Tables("table").Rows(i).Item(3))
-        Next
-        conn.Close()
+        Try
+            da = New SqlCeDataAdapter(sql, conn)
+            da.Fill(ds, "table")
+            ' Columns are read by position, so the table must keep the order cheque number, payee,
+            ' amount, date.
+            For i As Integer = 0 To ds.Tables(("table")).Rows.Count - 1
+                chenolist.Add(ds.Tables("table").Rows(i).Item(0))
+                payeelist.Add(ds.Tables("table").Rows(i).Item(1))
+                amountlist.Add(ds.Tables("table").Rows(i).Item(2))
+                chedatelist.Add(ds.Tables("table").Rows(i).Item(3))
+            Next
+        Finally
+            conn.Close()
+        End Try
     End Sub
 
     Private Sub generate_report()
@@ -108,6 +111,7 @@ Public Class report
         ' "Total". generate_report then loops once and sums only index 0. For example, amounts
         ' 100, 50, 30 become amountlist(0) = 180. It must run after collect_data and before
         ' generate_report.
+        If amountlist.Count = 0 Then amountlist.Add(0)
         For i As Integer = 1 To payeelist.Count - 1
             amountlist(0) = amountlist(0) + amountlist(i)
         Next
@@ -234,7 +238,7 @@ Public Class report
             Case "Chart"
                 Chart1.Series("Amount").ChartType = DataVisualization.Charting.SeriesChartType.Column
             Case "Plot"
-                Chart1.Series("Amount").ChartType = DataVisualization.Charting.SeriesChartType.BoxPlot
+                Chart1.Series("Amount").ChartType = DataVisualization.Charting.SeriesChartType.Point
             Case "Pyramid Rank"
                 Chart1.Series("Amount").ChartType = DataVisualization.Charting.SeriesChartType.Pyramid
         End Select
