@@ -98,7 +98,7 @@ Public Class reportsum
         End If
         If alltime.Checked = False Then
             ' Comparing whole dates makes both picked days part of the range.
-            datecl = " " & date_define & " BETWEEN '" & dateFrom.Value.Date & "' AND '" & dateTo.Value.Date & "' "
+            datecl = " " & date_define & " >= @dateFrom AND " & date_define & " < @dateTo "
             st += 2
         End If
 
@@ -145,18 +145,24 @@ Public Class reportsum
 
         mycon.ConnectionString = (InputStr)
         mycon.Open()
-        Adapater = New SqlCeDataAdapter(str, mycon)
-        ' These tests must stay in step with report_define, which only puts @cheBook or @payto in
-        ' the query when the same condition holds.
-        If byAccCB.Text <> "All" Then
-            Adapater.SelectCommand.Parameters.AddWithValue("@cheBook", byAccCB.Text)
-        End If
-        If byPayeeCB.Text <> "All" Then
-            Adapater.SelectCommand.Parameters.AddWithValue("@payto", byPayeeCB.Text)
-        End If
-        Adapater.Fill(ds, "history_record")
-
-        mycon.Close()
+        Try
+            Adapater = New SqlCeDataAdapter(str, mycon)
+            ' These tests must stay in step with report_define, which only puts @cheBook, @payto or
+            ' the date bounds in the query when the same condition holds.
+            If byAccCB.Text <> "All" Then
+                Adapater.SelectCommand.Parameters.AddWithValue("@cheBook", byAccCB.Text)
+            End If
+            If byPayeeCB.Text <> "All" Then
+                Adapater.SelectCommand.Parameters.AddWithValue("@payto", byPayeeCB.Text)
+            End If
+            If alltime.Checked = False Then
+                Adapater.SelectCommand.Parameters.AddWithValue("@dateFrom", dateFrom.Value.Date)
+                Adapater.SelectCommand.Parameters.AddWithValue("@dateTo", dateTo.Value.Date.AddDays(1))
+            End If
+            Adapater.Fill(ds, "history_record")
+        Finally
+            mycon.Close()
+        End Try
 
         Dim reportParam As New List(Of Microsoft.Reporting.WinForms.ReportParameter)
         reportParam.Add(New Microsoft.Reporting.WinForms.ReportParameter("genDate", DateTimePicker1.Text))
