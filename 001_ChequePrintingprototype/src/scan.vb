@@ -126,13 +126,15 @@ Partial Public Class scan
     ''' from the scaled copy, not from the full-resolution scan.
     ''' </summary>
     Private Function CropBitmap(ByRef bmp As Image, ByVal selection As Rectangle) As Image
-        Dim bmp1 As New Bitmap(PictureBox1.Image, PictureBox1.Width, PictureBox1.Height)
-        Dim newBitmap As New Bitmap(selection.Width, selection.Height)
-        Dim g = Graphics.FromImage(newBitmap)
-        ' Copies only the selection area from the scaled copy to (0,0), so the result is exactly
-        ' the selection's size.
-        g.DrawImage(bmp1, 0, 0, selection, GraphicsUnit.Pixel)
-        Return newBitmap
+        Using bmp1 As New Bitmap(PictureBox1.Image, PictureBox1.Width, PictureBox1.Height)
+            Dim newBitmap As New Bitmap(selection.Width, selection.Height)
+            Using g = Graphics.FromImage(newBitmap)
+                ' Copies only the selection area from the scaled copy to (0,0), so the result is exactly
+                ' the selection's size.
+                g.DrawImage(bmp1, 0, 0, selection, GraphicsUnit.Pixel)
+            End Using
+            Return newBitmap
+        End Using
     End Function
 
     Private Sub PictureBox1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
@@ -184,8 +186,13 @@ Partial Public Class scan
     Private Sub step2btn_Click(sender As Object, e As EventArgs) Handles step2btn.Click
 
         If step2ckbox.Checked = False Then
-            If Not selection.IsEmpty Then
-                PictureBox1.Image = CropBitmap(PictureBox1.Image.Clone(), selection)
+            Dim r As Rectangle = Rectangle.FromLTRB(Math.Min(selection.Left, selection.Right), Math.Min(selection.Top, selection.Bottom), Math.Max(selection.Left, selection.Right), Math.Max(selection.Top, selection.Bottom))
+            If r.Width > 0 And r.Height > 0 Then
+                Dim oldImage As Image = PictureBox1.Image
+                Dim copy As Image = DirectCast(oldImage.Clone(), Image)
+                PictureBox1.Image = CropBitmap(copy, r)
+                copy.Dispose()
+                oldImage.Dispose()
                 PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
 
                 PictureBox1.Refresh()
@@ -215,7 +222,8 @@ Partial Public Class scan
             If skip = MsgBoxResult.Yes Then
                 step2btn.Enabled = True
                 PictureBox1.Enabled = False
-
+            Else
+                step2ckbox.Checked = False
             End If
         ElseIf step2ckbox.Checked = False Then
             step2ckbox.Checked = False
@@ -318,6 +326,7 @@ Partial Public Class scan
                 brwBTN.Enabled = True
                 step1btn.Enabled = False
             Else
+                chequephoto = PictureBox1.ImageLocation
                 brwBTN.Enabled = True
                 step1btn.Enabled = True
             End If
@@ -334,17 +343,20 @@ Partial Public Class scan
         Timer1.Start()
     End Sub
 
+    Private ReadOnly helpFont As New Font("Arial", 14)
+    Private ReadOnly smallHelpFont As New Font("Arial", 13)
+
     Private Sub TextForm_Paint(sender As Object, e As PaintEventArgs) Handles TextForm.Paint
         Dim Brush As Brush = Brushes.OrangeRed
 
         ' Because the overlay is maximized and borderless, screen points from PointToScreen can be
         ' used directly. The -17 offset puts each hint just above its step label.
-        e.Graphics.DrawString("▼Step 1. You can scan from scanner or search your cheque paper from internet.", New Font("Arial", 14), Brush, step1lbl.PointToScreen(New Point(0, -17)))
+        e.Graphics.DrawString("▼Step 1. You can scan from scanner or search your cheque paper from internet.", helpFont, Brush, step1lbl.PointToScreen(New Point(0, -17)))
 
-        e.Graphics.DrawString("▼Step 2. Crop your cheque paper ", New Font("Arial", 14), Brush, step2lbl.PointToScreen(New Point(0, -17)))
+        e.Graphics.DrawString("▼Step 2. Crop your cheque paper ", helpFont, Brush, step2lbl.PointToScreen(New Point(0, -17)))
 
-        e.Graphics.DrawString("▼Step 3. Measure your cheque paper in inch.", New Font("Arial", 13), Brush, step3lbl.PointToScreen(New Point(-5, -17)))
-        e.Graphics.DrawString("If cheque paper size are 7 inch width X 3.5 inch height," & Environment.NewLine & " you should insert 700width X 350height ", New Font("Arial", 13), Brush, step3wlbl.PointToScreen(New Point(-5, 32)))
+        e.Graphics.DrawString("▼Step 3. Measure your cheque paper in inch.", smallHelpFont, Brush, step3lbl.PointToScreen(New Point(-5, -17)))
+        e.Graphics.DrawString("If cheque paper size are 7 inch width X 3.5 inch height," & Environment.NewLine & " you should insert 700width X 350height ", smallHelpFont, Brush, step3wlbl.PointToScreen(New Point(-5, 32)))
 
     End Sub
 

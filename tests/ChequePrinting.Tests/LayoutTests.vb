@@ -98,9 +98,10 @@ Public Class LayoutTests
                         s.brwBTN.PerformClick()
                         Ui.Until(Function() s.PictureBox1.Image IsNot Nothing)
                         s.step1btn.PerformClick()
-                        Mouse(s.PictureBox1, "OnMouseDown", 10, 10)
-                        Mouse(s.PictureBox1, "OnMouseMove", 410, 210)
-                        Mouse(s.PictureBox1, "OnMouseUp", 410, 210)
+                        ' Dragged up and to the left, from the selection's far corner.
+                        Mouse(s.PictureBox1, "OnMouseDown", 410, 210)
+                        Mouse(s.PictureBox1, "OnMouseMove", 10, 10)
+                        Mouse(s.PictureBox1, "OnMouseUp", 10, 10)
                         s.step2btn.PerformClick()
                         s.stp3W.Value = 650
                         s.stp3H.Value = 320
