@@ -29,41 +29,43 @@ Public Class updater
         For i As Integer = 0 To filenames.Count - 1
             Dim filepath As String = srcPath & "\updatefile\" & filenames(i)
 
-            Dim fsSrc As New FileStream(filepath, FileMode.Open)
-            ' FileMode.Create overwrites an existing file of the same name. An empty source still
-            ' yields an empty copy.
-            Dim fsDest As New FileStream(srcPath & "\" & filenames(i), FileMode.Create)
+            Using fsSrc As New FileStream(filepath, FileMode.Open)
+                ' FileMode.Create overwrites an existing file of the same name. An empty source still
+                ' yields an empty copy.
+                Using fsDest As New FileStream(srcPath & "\" & filenames(i), FileMode.Create)
 
-            Dim byteRead As Int32
-            Dim fileLenth As Long = fsSrc.Length
-            Dim buffer(1023) As Byte
+                    Dim byteRead As Int32
+                    Dim fileLenth As Long = fsSrc.Length
+                    Dim buffer(1023) As Byte
 
-            While fsSrc.Position < fileLenth
-                byteRead = fsSrc.Read(buffer, 0, 1024)
-                fsDest.Write(buffer, 0, byteRead)
-                Try
-                    ProgressBar1.Value += 1023
+                    While fsSrc.Position < fileLenth
+                        byteRead = fsSrc.Read(buffer, 0, 1024)
+                        fsDest.Write(buffer, 0, byteRead)
+                        Try
+                            ProgressBar1.Value += byteRead
 
-                    ' For example, a Value of 51150 with srcSize 102300 gives 0.5, shown as
-                    ' "50.00%".
-                    progress = ProgressBar1.Value / srcSize
-                    progress = progress * 100
-                    percent.Text = progress.ToString("0.00") & "%"
-                    percent.Refresh()
-                Catch ex As Exception
+                            ' For example, a Value of 51150 with srcSize 102300 gives 0.5, shown as
+                            ' "50.00%".
+                            progress = ProgressBar1.Value / srcSize
+                            progress = progress * 100
+                            percent.Text = progress.ToString("0.00") & "%"
+                            percent.Refresh()
+                        Catch ex As Exception
 
-                End Try
+                        End Try
 
-                ' The copy runs on the UI thread, so this keeps the window repainting between
-                ' chunks.
-                Application.DoEvents()
+                        ' The copy runs on the UI thread, so this keeps the window repainting between
+                        ' chunks.
+                        Application.DoEvents()
 
-            End While
+                    End While
 
 
-            fsDest.Flush()
-            fsDest.Close()
-            fsSrc.Close()
+                    fsDest.Flush()
+                    fsDest.Close()
+                    fsSrc.Close()
+                End Using
+            End Using
         Next
         percent.Text = "100%"
         Button1.Text = "Done"
@@ -98,14 +100,19 @@ Public Class updater
         ' The button text doubles as state; it reads "Done" only after downloadFile finishes, so
         ' the two strings must stay identical.
         If Button1.Text = "Done" Then
-            System.IO.Directory.Delete("updatefile", True)
+            System.IO.Directory.Delete(Path.Combine(Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location), "updatefile"), True)
             Me.Close()
         Else
             ' Disabling the button stops a second click from starting another copy while DoEvents
             ' pumps messages.
             Button1.Enabled = False
 
-            downloadFile(Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location), "")
+            Try
+                downloadFile(Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location), "")
+            Catch ex As Exception
+                Button1.Enabled = True
+                MsgBox("Update install failed: " & ex.Message)
+            End Try
         End If
     End Sub
 End Class
