@@ -237,36 +237,21 @@ Partial Public Class mainmenu
         My.Settings.dateformat = Sdate
         My.Settings.CsizeX = CsizeX
         My.Settings.CsizeY = CsizeY
-        Dim tmpx As Integer
-        Dim tmpy As Integer
+        My.Settings.areaX = Ar1X
+        My.Settings.areaY = Ar1Y
 
-        tmpx = Ar1X
-        tmpy = Ar1Y
-        My.Settings.areaX = tmpx
-        My.Settings.areaY = tmpy
-
-        tmpx = Ar2X
-        tmpy = Ar2Y
-        My.Settings.area2X = tmpx
-        My.Settings.area2Y = tmpy
+        My.Settings.area2X = Ar2X
+        My.Settings.area2Y = Ar2Y
 
 
-        tmpx = Ar3X
-        tmpy = Ar3Y
-        My.Settings.area3X = tmpx
-        My.Settings.area3Y = tmpy
+        My.Settings.area3X = Ar3X
+        My.Settings.area3Y = Ar3Y
 
-        tmpx = Ar4X
-        tmpy = Ar4Y
-        My.Settings.area4X = tmpx
-        My.Settings.area4Y = tmpy
+        My.Settings.area4X = Ar4X
+        My.Settings.area4Y = Ar4Y
 
-        Dim tmp As Integer
-
-        tmp = Ar1L
-        My.Settings.area1L = tmp
-        tmp = Ar3L
-        My.Settings.area3L = tmp
+        My.Settings.area1L = Ar1L
+        My.Settings.area3L = Ar3L
         My.Settings.profile = profile
         My.Settings.acpayeeX = AcpeopleX
         My.Settings.acpayeeY = AcpeopleY
