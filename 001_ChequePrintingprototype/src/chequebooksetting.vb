@@ -55,21 +55,21 @@ Public Class chequebooksetting
     Private Sub update_cheBook()
         Dim rcdSet As New SqlCeConnection
         Dim rcdSetCmd As SqlCeCommand
-        Dim rcdInsertst, KcdKeepYes, KcdKeepNo As String
+        Dim rcdInsertst, nextNumber, lastNumber As String
 
         If Not autoInc.Checked Then
             If MsgBox("You are not setting up your cheque cheque number. This will disable cheque number auto increment, Do you wish to continue? ", MsgBoxStyle.YesNo, "Cheque capacity warning") = MsgBoxResult.Yes Then
                 ' These are String variables, so 0 is stored as "0".
-                KcdKeepYes = 0
-                KcdKeepNo = 0
+                nextNumber = 0
+                lastNumber = 0
             Else
                 ' Answering No leaves the database row unchanged.
                 saveDeclined = True
                 Exit Sub
             End If
         Else
-            KcdKeepYes = nextNo.Text
-            KcdKeepNo = lastNo.Text
+            nextNumber = nextNo.Text
+            lastNumber = lastNo.Text
         End If
 
         rcdSet.ConnectionString = "Data Source=|DataDirectory|\history_record_set.sdf"
@@ -78,8 +78,8 @@ Public Class chequebooksetting
         rcdSet.Open()
         rcdSetCmd = New SqlCeCommand(rcdInsertst, rcdSet)
         rcdSetCmd.Parameters.AddWithValue("@styleProfile", PrintProfileCB.Text)
-        rcdSetCmd.Parameters.AddWithValue("@iniCheNo", KcdKeepYes)
-        rcdSetCmd.Parameters.AddWithValue("@lastCheNo", KcdKeepNo)
+        rcdSetCmd.Parameters.AddWithValue("@iniCheNo", nextNumber)
+        rcdSetCmd.Parameters.AddWithValue("@lastCheNo", lastNumber)
         rcdSetCmd.Parameters.AddWithValue("@cheBook", chebookCB.Text)
         rcdSetCmd.ExecuteNonQuery()
         rcdSet.Close()
