@@ -66,14 +66,20 @@ Public Class BookAndQueueTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Book A, numbered 000101 to 000150, open in the set-up window from the main window.
+    ''' </summary>
+    Private Shared Function BookSetting() As chequebooksetting
+        Ui.AddBook("Book A", "000101", "000150")
+        Ui.MainWindow().ToolStripMenuItem1.PerformClick()
+        Return Cheque_Printing__prototype.My.MyProject.Forms.chequebooksetting
+    End Function
+
     <Fact>
     Public Sub SettingUpABookWithoutARangeTurnsNumberingOff()
         Ui.Run(
             Sub()
-                Ui.AddBook("Book A", "000101", "000150")
-                Dim form As mainmenu = Ui.MainWindow()
-                form.ToolStripMenuItem1.PerformClick()
-                Dim setting As chequebooksetting = Cheque_Printing__prototype.My.MyProject.Forms.chequebooksetting
+                Dim setting As chequebooksetting = BookSetting()
                 ' Answering No to the warning keeps the window open and the book unchanged.
                 Ui.Answer("Yes", "No")
                 setting.autoInc.Checked = False
@@ -93,10 +99,7 @@ Public Class BookAndQueueTests
     Public Sub ABlankChequeNumberIsRefused()
         Ui.Run(
             Sub()
-                Ui.AddBook("Book A", "000101", "000150")
-                Dim form As mainmenu = Ui.MainWindow()
-                form.ToolStripMenuItem1.PerformClick()
-                Dim setting As chequebooksetting = Cheque_Printing__prototype.My.MyProject.Forms.chequebooksetting
+                Dim setting As chequebooksetting = BookSetting()
                 setting.nextNo.Text = ""
                 setting.svBtn.PerformClick()
 
