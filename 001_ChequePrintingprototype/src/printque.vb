@@ -267,12 +267,13 @@ Public Class printque
         conn.Open()
         For i As Integer = 0 To DataGridView1.Rows.Count - 1
             If DataGridView1.Rows(i).Cells(0).Value = True Then
-                Dim sqlstr As String = "DELETE FROM printq WHERE cheNo= @cheNo"
+                Dim sqlstr As String = "DELETE FROM printq WHERE cheNo= @cheNo AND chebook = @cheBook"
 
                 Dim sqlcmd As New SqlCeCommand(sqlstr, conn)
-                ' The delete matches on cheque number only, so every queued row with that number
-                ' goes, whatever its cheque book.
+                ' The delete matches on cheque number and cheque book, so another book's queued
+                ' row with the same number stays.
                 sqlcmd.Parameters.AddWithValue("@cheNo", DataGridView1.Rows(i).Cells(2).Value.ToString)
+                sqlcmd.Parameters.AddWithValue("@cheBook", DataGridView1.Rows(i).Cells(1).Value.ToString)
                 sqlcmd.ExecuteNonQuery()
             End If
         Next

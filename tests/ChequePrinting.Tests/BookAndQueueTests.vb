@@ -42,6 +42,27 @@ Public Class BookAndQueueTests
     End Sub
 
     <Fact>
+    Public Sub DeletingAQueuedChequeKeepsAnotherBooksChequeOfTheSameNumber()
+        Ui.Run(
+            Sub()
+                Ui.Sql("INSERT INTO printq (cheNo, payee, chebook) VALUES ('000101', 'Alice', 'Book A')")
+                Ui.Sql("INSERT INTO printq (cheNo, payee, chebook) VALUES ('000101', 'Bob', 'Book B')")
+                Dim form As mainmenu = Ui.MainWindow()
+                Ui.Answer(Ui.Window(Of printque)(
+                    Sub(queue)
+                        For Each row As DataGridViewRow In queue.DataGridView1.Rows
+                            row.Cells(0).Value = (row.Cells(1).Value = "Book A")
+                        Next
+                        queue.Button2.PerformClick()
+                        queue.Close()
+                    End Sub))
+                form.ToolStripButton7.PerformClick()
+
+                Assert.Equal({"Bob"}, Ui.Column("SELECT payee FROM printq"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AddingABookAsksItsNameThenSetsItUp()
         Ui.Run(
             Sub()
